@@ -61,7 +61,7 @@ Module ModuleSimulation
 
             For z = 0 To 4
                 m = m + 1
-                x(m) = .Item(z)
+                x(m) = .戦略(z)
                 m = m + 1
                 x(m) = .prob(z)
                 m = m + 1
@@ -117,7 +117,7 @@ Module ModuleSimulation
 
             For z = 0 To 4
                 m = m + 1
-                .Item(z) = x(m)
+                .戦略(z) = x(m)
                 m = m + 1
                 .prob(z) = x(m)
                 m = m + 1
@@ -181,7 +181,7 @@ Module ModuleSimulation
     ''' Copies unit c(i) into the yearly snapshot o(年数, i), with 総数 added and 優先順位, 判定値 and 実施判定
     ''' left out. 記録 sets those separately. Slots run from 0 to 160.
     ''' </summary>
-    Public Sub 移し変え_sim_f(ByRef c() As BMS_fin.weldavik.elements, ByVal i As Integer, ByRef o(,) As BMS_fin.weldavik.elements, ByVal 年数 As Integer)
+    Public Sub 移し変え_sim_f(ByRef c() As BMS_fin.weldavik.elements, ByVal i As Integer, ByRef o(,) As BMS_fin.weldavik.elements, ByVal 年数 As Integer, ByVal n As Integer)
         Dim x(1000)
         Dim z, y, m As Integer
 
@@ -211,7 +211,7 @@ Module ModuleSimulation
 
             For z = 0 To 4
                 m = m + 1
-                x(m) = .Item(z)
+                x(m) = .戦略(z)
                 m = m + 1
                 x(m) = .prob(z)
                 m = m + 1
@@ -236,7 +236,7 @@ Module ModuleSimulation
         End With
 
         m = 0
-        With o(年数, i)
+        With o(年数, n)
             .ID = x(m)
             m = m + 1
             .記録ID = x(m)
@@ -261,7 +261,7 @@ Module ModuleSimulation
 
             For z = 0 To 4
                 m = m + 1
-                .Item(z) = x(m)
+                .戦略(z) = x(m)
                 m = m + 1
                 .prob(z) = x(m)
                 m = m + 1
@@ -383,12 +383,19 @@ Module ModuleSimulation
     ''' other ic only accumulates.
     ''' </summary>
     Public Sub 記録(ByRef c() As BMS_fin.weldavik.elements, ByRef o(,) As BMS_fin.weldavik.elements, ByVal 年数 As Integer, ByVal i As Integer, ByVal ic As Integer, ByVal y_pri As Integer)
+        記録_def(c, o, 年数, i, ic, y_pri, i)
+    End Sub
+
+    ''' <summary>
+    ''' 記録 with the unit taken from c(i) and recorded at o(年数, n).
+    ''' </summary>
+    Public Sub 記録_def(ByRef c() As BMS_fin.weldavik.elements, ByRef o(,) As BMS_fin.weldavik.elements, ByVal 年数 As Integer, ByVal i As Integer, ByVal ic As Integer, ByVal y_pri As Integer, ByVal n As Integer)
 
         Select Case ic
             Case 1 '初回記録
-                移し変え_sim_f(c, i, o, 年数)
+                移し変え_sim_f(c, i, o, 年数, n)
             Case -1 '最終回記録(わざと全部使っていない)
-                移し変え_sim_f(c, i, o, 年数)
+                移し変え_sim_f(c, i, o, 年数, n)
                 Exit Sub
         End Select
 
@@ -396,17 +403,17 @@ Module ModuleSimulation
         ' are taken here only on the pass whose ic equals y_pri.
         If ic = y_pri Then
             Dim lw As Long = c(i).優先順位
-            o(年数, i).優先順位 = lw
+            o(年数, n).優先順位 = lw
             Dim d As Double = c(i).判定値
-            o(年数, i).判定値 = d
+            o(年数, n).判定値 = d
             Dim b As Boolean = c(i).実施判定
-            o(年数, i).実施判定 = b
+            o(年数, n).実施判定 = b
         End If
 
         Dim am, bm As Long
         Dim a, c_s, a_c_t As Double
         'コンポーネント別や変化を記録
-        With o(年数, i)
+        With o(年数, n)
             For ii As Long = 0 To 4
                 For j As Long = 0 To 4
                     am = .before(ii, j)
@@ -745,7 +752,7 @@ Module ModuleSimulation
                 o(年数, 単位数).部材別費消費用(ii) = .Rows(i)(部材の名前(ii) & "種別費用")
             Next
             For ii = 0 To 4
-                o(年数, 単位数).Item(ii) = .Rows(i)("戦略" & 部材の名前(ii))
+                o(年数, 単位数).戦略(ii) = .Rows(i)("戦略" & 部材の名前(ii))
             Next
             For ii = 0 To 4
                 o(年数, 単位数).prob(ii) = .Rows(i)("確率ID" & 部材の名前(ii))

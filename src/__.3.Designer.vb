@@ -780,4 +780,10 @@ Partial Class 点検
         InitializeComponentPart6()
         InitializeComponentPart7()
     End Sub
+    Private Sub InitializeComponentPart3()
+    End Sub
+    Private Sub InitializeComponentPart4()
+    End Sub
+    Private Sub InitializeComponentPart5()
+    End Sub
 End Class

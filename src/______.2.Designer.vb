@@ -53,6 +53,7 @@ Partial Public Class 修繕政策選定
     Friend WithEvents bt抽出 As System.Windows.Forms.Button
     Friend WithEvents bt一般化 As System.Windows.Forms.Button
     Friend WithEvents bt解除 As System.Windows.Forms.Button
+    Friend WithEvents lb対象部材 As System.Windows.Forms.Label
     Friend WithEvents Db工法 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
@@ -68,4 +69,10 @@ Partial Public Class 修繕政策選定
     Friend WithEvents OleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand3 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand3 As System.Data.OleDb.OleDbCommand
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+    Private Sub InitializeComponent()
+    End Sub
 End Class

@@ -22,6 +22,15 @@ Partial Public Class 修繕政策選定
     Dim 橋梁名 As String
     Dim nc As Integer
     Dim dcode() As Integer
+    Dim ds選定 As DataSet
+    Dim dtグループ As DataTable
+    Dim dvグループ As New DataView
+    Dim i, j, k, m, n, jmax, IDN As Integer
+    Dim c2, c3, c4, c5 As Integer
+    Dim gr, grp As String
+    Dim array() As String
+    Dim 修繕リスト As Object(,,)
+    Dim r5 As DataRow
 
     Private Sub bt2追加_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt2追加.Click
         c1 = dt工法.Rows.Count

@@ -638,4 +638,6 @@ Partial Public Class 最適修繕政策
         Call InitializeComponentPart6()
         Call InitializeComponentPart7()
     End Sub
+    Private Sub InitializeComponentPart2()
+    End Sub
 End Class

@@ -70,4 +70,8 @@ Partial Public Class 補修候補結果
         Me.Close()
     End Sub
 
+    ' Each page shows the chart as it stands on the screen.
+    Private Sub PDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        e.Graphics.DrawImage(チャートの図(Chart_repair), e.MarginBounds.Location)
+    End Sub
 End Class

@@ -59,4 +59,8 @@ Public Class 経年的費消費用
     Handles Chart_cost.ChartSelected
     End Sub
 
+    ' Each page shows the chart as it stands on the screen.
+    Private Sub PDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        e.Graphics.DrawImage(チャートの図(Chart_cost), e.MarginBounds.Location)
+    End Sub
 End Class

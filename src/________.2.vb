@@ -447,7 +447,7 @@ Partial Public Class シミュレーション
 
             With c_ele(j)
                 For n = 0 To 4
-                    .維持補修引当金繰入額 = .維持補修引当金繰入額 + (c_ele(j).get_ave(n, 0) * c_ele(j).get_総数(n))
+                    .維持補修引当金繰入額 = .維持補修引当金繰入額 + (c_ele(j).ave(n, 0) * c_ele(j).総数(n))
                 Next
 
 
@@ -461,11 +461,11 @@ Partial Public Class シミュレーション
                             ' other ranks add their average.
                             r = 0
                         ElseIf k = 4 Then
-                            r = c_ele(j).get_cost(max, k) + c_ele(j).get_ave(max, c_ele(j).get_level(max, 4)) - c_ele(j).get_ave(max, 0)
+                            r = c_ele(j).cost(max, k) + c_ele(j).ave(max, c_ele(j).level(max, 4)) - c_ele(j).ave(max, 0)
                         Else
-                            r = c_ele(j).get_ave(max, k)
+                            r = c_ele(j).ave(max, k)
                         End If
-                        .繰延維持補修引当金 = .繰延維持補修引当金 + (c_ele(j).get_before(max, k) * r)
+                        .繰延維持補修引当金 = .繰延維持補修引当金 + (c_ele(j).before(max, k) * r)
 
                     Next
                 Next
@@ -502,13 +502,13 @@ Partial Public Class シミュレーション
                 past普通引当金(0, n) = c_ele(j).繰延維持補修引当金
                 For max = 0 To 4
                     For k = 0 To 4
-                        past(0, n, max, k) = c_ele(j).get_before(max, k)
+                        past(0, n, max, k) = c_ele(j).before(max, k)
 
                         ' Slot 0 of the comparison state is filled only under a state constraint.
                         ' The budget mode does not use it.
                         If Not (制約判定 = 0) Or 制約判定 = 3 Then
 
-                            現状計算用(0, n, max, k) = c_ele(j).get_before(max, k)
+                            現状計算用(0, n, max, k) = c_ele(j).before(max, k)
 
                         End If
 
@@ -738,13 +738,13 @@ Partial Public Class シミュレーション
 
                             ' Each count is averaged over the cycles and floored; the fractional
                             ' part is kept in lp.
-                            lp(0, k, n) = CDbl(.get_before(k, n) / Ncycle)
-                            .set_before(k, n, CInt(System.Math.Round(Int(lp(0, k, n)))))
-                            lp(0, k, n) = lp(0, k, n) - .get_before(k, n)
+                            lp(0, k, n) = CDbl(.before(k, n) / Ncycle)
+                            .before(k, n) = CInt(System.Math.Round(Int(lp(0, k, n))))
+                            lp(0, k, n) = lp(0, k, n) - .before(k, n)
 
-                            cp(0, k) += .get_before(k, n)
-                            .実施数 = .実施数 + .get_repair_go(k, n)
-                            .対象数 = .対象数 + .get_repair(k, n)
+                            cp(0, k) += .before(k, n)
+                            .実施数 = .実施数 + .repair_go(k, n)
+                            .対象数 = .対象数 + .repair(k, n)
                         Next
 
                         ' The flooring loses members; the remainder goes back one each to the
@@ -752,10 +752,10 @@ Partial Public Class シミュレーション
                         ' floors sum to 9 and rank 0 gets the extra one, giving 4, 3, 3. If the
                         ' averaged counts sum to 総数, the remainder is at most 4, so n stays within
                         ' 0 to 4.
-                        r = CInt(.get_総数(k) - cp(0, k))            '小数点による余り
+                        r = CInt(.総数(k) - cp(0, k))            '小数点による余り
                         If r <> 0 Then                    '余りが存在する制度のとき
                             For n = 0 To r - 1                '余りの数分繰り返す
-                                .set_before(k, n, .get_before(k, n) + 1)
+                                .before(k, n) = .before(k, n) + 1
                             Next
 
                         End If
@@ -777,10 +777,10 @@ Partial Public Class シミュレーション
                     For k = 0 To 4
 
                         ' Adds up the rank-4 members over all units and all years 1 to term.
-                        over += .get_before(k, 4)
+                        over += .before(k, 4)
 
-                        r = CDbl(.get_部材別費消費用(k) / Ncycle)
-                        .set_部材別費消費用(k, r)
+                        r = CDbl(.部材別費消費用(k) / Ncycle)
+                        .部材別費消費用(k) = r
 
                     Next
 
@@ -829,14 +829,14 @@ Partial Public Class シミュレーション
 
                             Case Else
 
-                                If .get_総数(j) <> 0 Then
+                                If .総数(j) <> 0 Then
 
                                     ' Member types 0, 1 and 3 are rescaled by area per member. For
                                     ' example, area 200, count 4 and cost 10 give 500. Types 2 and
                                     ' 4 stay unchanged. A zero count is skipped so there is no
                                     ' division by zero.
-                                    .set_cost(j, k, .get_cost(j, k) * .橋梁面積 / .get_総数(j))
-                                    .set_ave(j, k, .get_ave(j, k) * .橋梁面積 / .get_総数(j))
+                                    .cost(j, k) = .cost(j, k) * .橋梁面積 / .総数(j)
+                                    .ave(j, k) = .ave(j, k) * .橋梁面積 / .総数(j)
 
                                 End If
 
@@ -892,24 +892,24 @@ Partial Public Class シミュレーション
 
 
                                 With y_ele(i_sub)
-                                    Call 劣化シミュレーション(r, reidx, wrank, .get_prob(ridx))
+                                    Call 劣化シミュレーション(r, reidx, wrank, .prob(ridx))
                                     ' A higher rank means the member deteriorated during the year,
                                     ' and it is counted under its new rank.
                                     If (wrank > reidx) Then            '機能の移行があった場合，　reidx -> wrank　である。
-                                        .set_candi(ridx, wrank, .get_candi(ridx, wrank) + 1)
+                                        .candi(ridx, wrank) = .candi(ridx, wrank) + 1
 
 
-                                        If (wrank = .get_level(ridx, wrank)) Then           ' 最大の機能への移行
-                                            dum = .get_no_repair(ridx, wrank)
-                                            .set_no_repair(ridx, wrank, dum + 1)
+                                        If (wrank = .level(ridx, wrank)) Then           ' 最大の機能への移行
+                                            dum = .no_repair(ridx, wrank)
+                                            .no_repair(ridx, wrank) = dum + 1
                                         Else                                                      ' 未満の機能への移行
-                                            dum = .get_repair(ridx, wrank)
-                                            .set_repair(ridx, wrank, dum + 1)
+                                            dum = .repair(ridx, wrank)
+                                            .repair(ridx, wrank) = dum + 1
                                         End If
 
                                     Else                                      '機能の移行がない場合，　reidx -> reidx　である。
-                                        dum = .get_still(ridx, reidx)
-                                        .set_still(ridx, reidx, dum + 1)                 ' 現状の機能を維持した場合の要素数
+                                        dum = .still(ridx, reidx)
+                                        .still(ridx, reidx) = dum + 1                 ' 現状の機能を維持した場合の要素数
 
                                     End If
                                 End With
@@ -919,11 +919,11 @@ Partial Public Class シミュレーション
                     ' Members still in rank 4 after the year are stored as over_still and moved
                     ' into the rank-4 repair count, so rank 4 never keeps a still count.
                     With y_ele(i_sub)
-                        max = .get_repair(ridx, 4)
-                        n = .get_still(ridx, 4)
-                        .set_over_still(ridx, n)
-                        .set_repair(ridx, 4, max + n)
-                        .set_still(ridx, 4, 0)
+                        max = .repair(ridx, 4)
+                        n = .still(ridx, 4)
+                        .over_still(ridx) = n
+                        .repair(ridx, 4) = max + n
+                        .still(ridx, 4) = 0
 
                     End With
                 Next
@@ -948,7 +948,7 @@ Partial Public Class シミュレーション
                             For reidx = 0 To 4
 
                                 With y_ele(i_sub)
-                                    現状計算用(1, i_sub, ridx, reidx) = .get_still(ridx, reidx) + .get_repair(ridx, reidx) + .get_no_repair(ridx, reidx)
+                                    現状計算用(1, i_sub, ridx, reidx) = .still(ridx, reidx) + .repair(ridx, reidx) + .no_repair(ridx, reidx)
                                 End With
 
                             Next
@@ -1001,11 +1001,11 @@ Partial Public Class シミュレーション
             For max = 0 To 単位数
                 For min = 0 To 4
                     For j = 0 To 4
-                        past(m, max, min, j) = y_ele(max).get_after(min, j)
+                        past(m, max, min, j) = y_ele(max).after(min, j)
                         ' Feeds this year's after-state in as the next year's comparison state.
                         ' The last year is skipped because the array only goes up to term.
                         If (制約判定 <> 0) And (m <> term) Then
-                            現状計算用(m + 1, max, min, j) = y_ele(max).get_after(min, j)
+                            現状計算用(m + 1, max, min, j) = y_ele(max).after(min, j)
                         End If
 
                     Next

@@ -307,15 +307,15 @@ Partial Public Class シミュレーション
                     ' The state-0 count is not read directly. It is the total minus n_table(ii,
                     ' 0). Example: 総数 10 and n_table 3 give 7.
                     .before(ii, 0) = .総数(ii) - n_table(ii, 0)
-                    .strategy(ii) = 選択戦略(ik, ii)
+                    .戦略(ii) = 選択戦略(ik, ii)
                 Next
 
                 For ii As Integer = 0 To 4
-                    dv政策.RowFilter = "橋梁名='" + .橋梁名 + "' and 部材='" + 部材(ii) + "' and 戦略名='" + .strategy(ii) + "' and 損傷形態='" + 選択損傷(ii) + "'"
+                    dv政策.RowFilter = "橋梁名='" + .橋梁名 + "' and 部材='" + 部材(ii) + "' and 戦略名='" + .戦略(ii) + "' and 損傷形態='" + 選択損傷(ii) + "'"
                     ' When there is no policy for this bridge, the shared '一般' row is used. At
                     ' least one of the two must match, or Item(0) fails.
                     If dv政策.Count = 0 Then
-                        dv政策.RowFilter = "橋梁名='一般' and 部材='" + 部材(ii) + "' and 戦略名='" + .strategy(ii) + "' and 損傷形態='" + 選択損傷(ii) + "'"
+                        dv政策.RowFilter = "橋梁名='一般' and 部材='" + 部材(ii) + "' and 戦略名='" + .戦略(ii) + "' and 損傷形態='" + 選択損傷(ii) + "'"
                     End If
                     Dim wrk_han As Integer = CInt(dv政策.Item(0)("劣化過程参照ID"))
                     ' The result is a position in 推移対応, which is the first index of pi. It is -1

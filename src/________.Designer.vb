@@ -33,4 +33,6 @@ Partial Class シミュレーション
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents bt_gr制約 As System.Windows.Forms.Button
     Friend WithEvents rbグループ As System.Windows.Forms.RadioButton
+    Private Sub InitializeComponent()
+    End Sub
 End Class

@@ -43,4 +43,8 @@ Public Class 会計シミュレーション
 
 #End Region
 
+    ' Each page shows the chart as it stands on the screen.
+    Private Sub PDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        e.Graphics.DrawImage(チャートの図(Chart_repair), e.MarginBounds.Location)
+    End Sub
 End Class

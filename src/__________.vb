@@ -49,4 +49,13 @@ Public Class シミュレーション結果
         Close()
     End Sub
 
+    ' Each page shows the chart as it stands on the screen.
+    Private Sub PDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        e.Graphics.DrawImage(チャートの図(Chart_all), e.MarginBounds.Location)
+    End Sub
+
+    Private Sub M保存_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        チャートを図として保存(SaveF, Chart_all)
+        MessageBox.Show("保存しました。")
+    End Sub
 End Class

@@ -557,4 +557,19 @@ Module y_utilitymodule
     Public Const D010橋梁基本 As String = "D010橋梁基本"
     Public Const E031橋梁部材損傷 As String = "E031橋梁部材損傷"
     Public ul条件判定1 As Boolean
+
+    ''' <summary>
+    ''' Shows the save dialog it is handed and saves the chart as a picture under the chosen name.
+    ''' </summary>
+    Public Sub チャートを図として保存(ByVal f As SaveFileDialog, ByVal chart As Control)
+        If f.ShowDialog() = DialogResult.OK Then
+            チャートの図(chart).Save(f.FileName)
+        End If
+    End Sub
+
+    Public Function チャートの図(ByVal chart As Control) As Bitmap
+        Dim bmp As New Bitmap(chart.Width, chart.Height)
+        chart.DrawToBitmap(bmp, New Rectangle(0, 0, chart.Width, chart.Height))
+        Return bmp
+    End Function
 End Module

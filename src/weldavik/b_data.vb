@@ -260,5 +260,132 @@ Public Class b_data
     End Property
 #End Region
 
+#Region "部材別の別名"
+    ''' <summary>
+    ''' The same slots as 面積(i), 長さ(i) and 総数(i) under each member's name (i = 0 床版, 1 桁,
+    ''' 2 下部, 3 鋼桁, 4 支承).
+    ''' </summary>
+    Public Property 床版面積() As Double
+        Get
+            Return 面積(0)
+        End Get
+        Set(ByVal Value As Double)
+            面積(0) = Value
+        End Set
+    End Property
+    Public Property 桁面積() As Double
+        Get
+            Return 面積(1)
+        End Get
+        Set(ByVal Value As Double)
+            面積(1) = Value
+        End Set
+    End Property
+    Public Property 下部面積() As Double
+        Get
+            Return 面積(2)
+        End Get
+        Set(ByVal Value As Double)
+            面積(2) = Value
+        End Set
+    End Property
+    Public Property 鋼桁面積() As Double
+        Get
+            Return 面積(3)
+        End Get
+        Set(ByVal Value As Double)
+            面積(3) = Value
+        End Set
+    End Property
+    Public Property 支承面積() As Double
+        Get
+            Return 面積(4)
+        End Get
+        Set(ByVal Value As Double)
+            面積(4) = Value
+        End Set
+    End Property
+    Public Property 床版長さ() As Double
+        Get
+            Return 長さ(0)
+        End Get
+        Set(ByVal Value As Double)
+            長さ(0) = Value
+        End Set
+    End Property
+    Public Property 桁長さ() As Double
+        Get
+            Return 長さ(1)
+        End Get
+        Set(ByVal Value As Double)
+            長さ(1) = Value
+        End Set
+    End Property
+    Public Property 下部長さ() As Double
+        Get
+            Return 長さ(2)
+        End Get
+        Set(ByVal Value As Double)
+            長さ(2) = Value
+        End Set
+    End Property
+    Public Property 鋼桁長さ() As Double
+        Get
+            Return 長さ(3)
+        End Get
+        Set(ByVal Value As Double)
+            長さ(3) = Value
+        End Set
+    End Property
+    Public Property 支承長さ() As Double
+        Get
+            Return 長さ(4)
+        End Get
+        Set(ByVal Value As Double)
+            長さ(4) = Value
+        End Set
+    End Property
+    Public Property 床版計数_総数() As Integer
+        Get
+            Return 総数(0)
+        End Get
+        Set(ByVal Value As Integer)
+            総数(0) = Value
+        End Set
+    End Property
+    Public Property 桁計数_総数() As Integer
+        Get
+            Return 総数(1)
+        End Get
+        Set(ByVal Value As Integer)
+            総数(1) = Value
+        End Set
+    End Property
+    Public Property 下部計数_総数() As Integer
+        Get
+            Return 総数(2)
+        End Get
+        Set(ByVal Value As Integer)
+            総数(2) = Value
+        End Set
+    End Property
+    Public Property 鋼桁計数_総数() As Integer
+        Get
+            Return 総数(3)
+        End Get
+        Set(ByVal Value As Integer)
+            総数(3) = Value
+        End Set
+    End Property
+    Public Property 支承計数_総数() As Integer
+        Get
+            Return 総数(4)
+        End Get
+        Set(ByVal Value As Integer)
+            総数(4) = Value
+        End Set
+    End Property
+#End Region
+
 End Class
 End Namespace
