@@ -53,7 +53,10 @@ Namespace Global.System.Data.OleDb
         Public Overrides Sub Open()
             If 接続 IsNot Nothing Then Throw New InvalidOperationException("The connection was not closed. The connection's current state is open.")
             ' Backslashes read as slashes; "C:/..." is not rooted here, so it lies under the working folder.
-            Dim ファイル As String = Path.GetFullPath(DataSource.Replace("\"c, "/"c))
+            ' A drive letter is the same in either case on Windows ("c:\..." is "C:\...").
+            Dim 位置 As String = DataSource.Replace("\"c, "/"c)
+            If 位置.Length > 1 AndAlso 位置(1) = ":"c Then 位置 = Char.ToUpper(位置(0)) & 位置.Substring(1)
+            Dim ファイル As String = Path.GetFullPath(位置)
             If Not File.Exists(ファイル) Then Throw New OleDbException("Could not find file '" & DataSource & "'.")
             接続 = New SqliteConnection("Data Source=" & ファイル)
             接続.Open()
