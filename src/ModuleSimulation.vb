@@ -723,6 +723,7 @@ Module ModuleSimulation
         Dim ii, j As Integer
 
         With tb
+            o(年数, 単位数).記録ID = .Rows(i)("ID")
             o(年数, 単位数).橋梁名 = .Rows(i)("橋梁名")
             o(年数, 単位数).上下 = .Rows(i)("上下")
             o(年数, 単位数).グループ = .Rows(i)("集団")

@@ -196,6 +196,7 @@ Partial Public Class シミュレーション
 
         If test = rb全橋梁.Checked Then
             Call 抽出(False)
+            If bldata = True Then Call chart_data(True)
 
         ElseIf test = rb個別橋梁.Checked Then
 
@@ -219,6 +220,7 @@ Partial Public Class シミュレーション
         Dim test As Boolean = True
         If test = rb全橋梁.Checked Then
             Call 抽出(False)
+            If bldata = True Then Call chart_data(True)
 
         ElseIf test = rb個別橋梁.Checked Then
 

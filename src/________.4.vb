@@ -96,9 +96,8 @@ Partial Public Class シミュレーション
 
 #Region "既存読込みの時"
     Private Sub インプットシミュレーション結果()
-        ' A table already in the dataset is not read again. o_ele is then neither rebuilt nor
-        ' cleared and keeps the data of the last load.
-        If dssimulation.Tables.Contains(oldtable) Then Exit Sub
+        ' A table already in the dataset is read again, so o_ele always holds the chosen result.
+        If dssimulation.Tables.Contains(oldtable) Then dssimulation.Tables.Remove(oldtable)
 
         Dim i_term As Integer
         Dim nrecord As Integer = 192
@@ -141,19 +140,25 @@ Partial Public Class シミュレーション
         ' Parsed as (rb = rbグループ.Checked) = True. Since rb is True, this holds exactly when rbグループ
         ' is checked.
         If rb = rbグループ.Checked = True Then
+            ' Every unit of the chosen group.
+            ReDim 抽出行列(単位数)
+            抽出単位数 = -1
             For i_kasho = 0 To 単位数
-                If o_ele(1, i_kasho).橋梁名 = cb橋梁名.SelectedItem Then
-                    remember = o_ele(1, i_kasho).記録ID
+                If o_ele(1, i_kasho).グループ = cb_group.SelectedItem Then
+                    抽出単位数 = 抽出単位数 + 1
+                    抽出行列(抽出単位数) = o_ele(1, i_kasho).記録ID
                 End If
             Next i_kasho
-
-            抽出行列(i_print_unit) = remember
         Else
             If rb個別橋梁.Checked = True Then
                 cons = 0
-                If cb上下.SelectedText = "上部工＆下部工" Then
+                If cb上下.SelectedItem = "上部工＆下部工" Then
                     cons = 1
                     n上下 = True
+                    no下 = True
+                ElseIf cb上下.SelectedItem = "上部工" Then
+                    n上下 = True
+                Else
                     no下 = True
                 End If
 
@@ -325,14 +330,17 @@ Partial Public Class シミュレーション
             tb優先順位 = dssimulation.Tables("優先順位テーブル")
             oda優先.Fill(dssimulation, "優先順位テーブル")
             Dim my_record(単位数) As Integer
+            Dim i_top As Integer
             Dim dr_order As DataRow
             For i_yr = 1 To term Step 1
                 For i_ele = 0 To 単位数 Step 1
                     ' Turns rank into unit index for the year, so the rows below come out in rank
-                    ' order. 優先順位 must be unique and within 0 to 単位数. For example, ranks (2, 0, 1)
-                    ' for units 0 to 2 give my_record = (1, 2, 0). A repeated rank leaves some
-                    ' slot with whatever the previous year, or zero, put there.
-                    my_record(o_ele(i_yr, i_ele).優先順位) = i_ele
+                    ' order. 優先順位 is the rank within the unit's group, and the units of a group
+                    ' stand together from i_top, so each group's rows follow in its rank order. For
+                    ' example, ranks (1, 0, 0) for units 0 to 2 in groups (A, A, B) give my_record =
+                    ' (1, 0, 2).
+                    If i_ele = 0 OrElse o_ele(i_yr, i_ele).グループ <> o_ele(i_yr, i_ele - 1).グループ Then i_top = i_ele
+                    my_record(i_top + o_ele(i_yr, i_ele).優先順位) = i_ele
                 Next
                 For i_order = 0 To 単位数 Step 1
                     dr_order = tb優先順位.NewRow

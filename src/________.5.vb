@@ -441,6 +441,9 @@ Partial Public Class シミュレーション
         Dim 項目数 As Integer = 192
         Dim member(項目数), type(項目数) As String
         経年アウトプット項目(member, type)
+        ' A result saved or loaded before under this name is dropped from the set, which make_and_fill
+        ' adds the new table to.
+        If dssimulation.Tables.Contains(tbname) Then dssimulation.Tables.Remove(tbname)
         make_and_fill(odachart, ocnChart, dssimulation, tbchart, tbname, member, type, 項目数, makes)
         ' Stays as the failure text unless make_and_fill sets makes to True. The rows and the
         ' summary file are written only after that.
@@ -459,7 +462,7 @@ Partial Public Class シミュレーション
     Private Sub write_record(ByVal tablename As String)
         Dim str As String
         Dim _fi As System.IO.StreamWriter
-        str = "C:\Program Files\BMS_1\data_source\simulation\" & tablename & ".txt"
+        str = ("C:\Program Files\BMS_1\data_source\simulation\" & tablename & ".txt").Replace("\"c, Path.DirectorySeparatorChar)
         _fi = System.IO.File.CreateText(str)
         _fi.Close()
         ' Append is False, so this replaces the file's contents. read_record opens the file with
@@ -506,6 +509,7 @@ Partial Public Class シミュレーション
         Dim str1 As String
         Dim sr As StreamReader
         Dim i As Integer
+        txt名 = txt名.Replace("\"c, Path.DirectorySeparatorChar)
         If File.Exists(txt名) Then
             sr = New StreamReader(txt名, System.Text.Encoding.Default)
             str1 = sr.ReadLine
@@ -580,7 +584,7 @@ Partial Public Class シミュレーション
             End If
             delete_table(ocnChart, str_list)
             ' The text file is named after the table and uses the same folder as write_record.
-            txt_name = "C:\Program Files\BMS_1\data_source\simulation\" & lbox既存テーブル.SelectedItem & ".txt"
+            txt_name = ("C:\Program Files\BMS_1\data_source\simulation\" & lbox既存テーブル.SelectedItem & ".txt").Replace("\"c, Path.DirectorySeparatorChar)
             If System.IO.File.Exists(txt_name) Then
                 File.Delete(txt_name)
             End If
