@@ -284,14 +284,14 @@ Public Class グループ予算制約
             Dim 割り当て As Integer
 
             With frシミュレーション
-                For i = 0 To .グループ数
-                    sum = sum + .割合(i)
-                Next
-
                 For i = 0 To ltグループ.SelectedItems.Count - 1
                     ' The list is filled in group order, so the list index equals the group index.
                     ijI = ltグループ.SelectedIndices(i)
                     .割合(ijI) = 予算
+                Next
+
+                For i = 0 To .グループ数
+                    sum = sum + .割合(i)
                 Next
 
                 For i = 0 To .年

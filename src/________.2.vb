@@ -392,7 +392,7 @@ Partial Public Class シミュレーション
         term = CInt(tb_term.Text)
 
 
-        Call 条件確認(term)
+        If Not 条件確認(term) Then Exit Sub
 
         lb_p.Visible = False
         lb_penalty.Visible = False
@@ -520,6 +520,7 @@ Partial Public Class シミュレーション
 
             If 制約判定 = 2 Then
                 ' Keeping the current state means every year is compared with the year-0 state.
+                ReDim 状態制約(term)
                 Call 現状は(0, 状態制約, 0, 単位数)
             End If
 
@@ -558,12 +559,12 @@ Partial Public Class シミュレーション
 
 
     End Sub
-    Private Sub 条件確認(ByVal term As Integer)
+    Private Function 条件確認(ByVal term As Integer) As Boolean
 
         If blreserve = False Then
 
             If MsgBox("前回の結果が保存されていません。シミュレーションを続けてよろしいですか？", MsgBoxStyle.OKCancel) = MsgBoxResult.Cancel Then
-                Exit Sub
+                Exit Function
             End If
 
         End If
@@ -596,7 +597,7 @@ Partial Public Class シミュレーション
                             フォーム.ShowDialog()
                         Case DialogResult.Cancel
 
-                            Exit Sub
+                            Exit Function
 
                     End Select
 
@@ -619,7 +620,7 @@ Partial Public Class シミュレーション
                         フォーム.ShowDialog()
 
                     Case DialogResult.Cancel
-                        Exit Sub
+                        Exit Function
 
                 End Select
 
@@ -630,14 +631,14 @@ Partial Public Class シミュレーション
 
             If tx指定損傷度.Text = "" Then
                 MessageBox.Show("管理水準をを設定してください．")
-                Exit Sub
+                Exit Function
 
             ElseIf tx指定損傷度.Text > 5 Then
                 MessageBox.Show("管理水準は１～５の値を代入してください．")
-                Exit Sub
+                Exit Function
             ElseIf tx指定損傷度.Text < 1 Then
                 MessageBox.Show("管理水準は１～５の値を代入してください．")
-                Exit Sub
+                Exit Function
             End If
 
             ' The same target level applies to every year from 0 to term.
@@ -651,12 +652,12 @@ Partial Public Class シミュレーション
 
         If tb_term.Text = "" Then
             MessageBox.Show("シミュレーション期間を設定してください．")
-            Exit Sub
+            Exit Function
 
         End If
 
-
-    End Sub
+        条件確認 = True
+    End Function
 
 
 
@@ -671,8 +672,8 @@ Partial Public Class シミュレーション
         グループ番号(0) = 0
         For i = 0 To グループ数
             象徴.RowFilter = "グループ='" + Replace(グループ名(i), "'", "''") + "'"
-            グループ番号(i + 1) = グループ番号(i) + 象徴.Count
-            グループ要素数(i) = 象徴.Count - 1
+            グループ番号(i + 1) = グループ番号(i) + 象徴.Count * (単位数 + 1) \ tbグループ.Rows.Count
+            グループ要素数(i) = 象徴.Count * (単位数 + 1) \ tbグループ.Rows.Count - 1
         Next
 
 
@@ -813,7 +814,7 @@ Partial Public Class シミュレーション
 
         Dim i, j, k As Integer
 
-        For i = 0 To 単位数 - 1
+        For i = 0 To 単位数
 
             For j = 0 To 4
 
@@ -948,7 +949,7 @@ Partial Public Class シミュレーション
                             For reidx = 0 To 4
 
                                 With y_ele(i_sub)
-                                    現状計算用(1, i_sub, ridx, reidx) = .still(ridx, reidx) + .repair(ridx, reidx) + .no_repair(ridx, reidx)
+                                    現状計算用(m, i_sub, ridx, reidx) = .still(ridx, reidx) + .repair(ridx, reidx) + .no_repair(ridx, reidx)
                                 End With
 
                             Next
@@ -1017,7 +1018,7 @@ Partial Public Class シミュレーション
                 End If
 
                 Call 記録(y_ele, o_ele, m, max, icycle, y_ic)
-                Call 記録(c_ele, o_ele, m, max, -1, 0)
+                Call 記録_def(c_ele, o_ele, m, Array.FindIndex(c_ele, Function(e) e.記録ID = max), -1, 0, max)
 
             Next
 

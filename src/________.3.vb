@@ -144,12 +144,13 @@ Partial Public Class シミュレーション
         Dim bb As Integer
 
         For i = 0 To グループ数
-            e = 状態制約(i)
-            j = グループ番号(index)
-            k = グループ番号(index + 1) - 1
+            e = 状態制約(0)
+            j = グループ番号(i)
+            k = グループ番号(i + 1) - 1
 
             For s = 0 To グループ要素数(i)
                 現状は(it, 状態制約, j, k)
+                f = 状態制約(it)
                 With y(ch_pri(i, s))
                     If .実施判定 = False Then
                         If f > e Then
@@ -232,7 +233,7 @@ Partial Public Class シミュレーション
             Next
 
             ' "/" divides as Double, so a range with no units gives NaN instead of an exception.
-            res(i) = wrk_mean / wrk_bottom
+            res(年数) = wrk_mean / wrk_bottom
         End With
     End Sub
 #End Region

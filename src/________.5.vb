@@ -506,6 +506,8 @@ Partial Public Class シミュレーション
         Dim str1 As String
         Dim sr As StreamReader
         Dim i As Integer
+        ' The fixed path is written with Windows separators; read it with this system's own.
+        txt名 = txt名.Replace("\"c, Path.DirectorySeparatorChar)
         If File.Exists(txt名) Then
             sr = New StreamReader(txt名, System.Text.Encoding.Default)
             str1 = sr.ReadLine

@@ -9,8 +9,8 @@ Module y_部材Module
     Public Function 部材の名前(ByVal i As Integer) As String
         Select Case i
             Case 0 : 部材の名前 = "コンクリート床版"
-            Case 1 : 部材の名前 = "コンクリート下部工"
-            Case 2 : 部材の名前 = "コンクリート桁"
+            Case 1 : 部材の名前 = "コンクリート桁"
+            Case 2 : 部材の名前 = "コンクリート下部工"
             Case 3 : 部材の名前 = "鋼桁"
             Case 4 : 部材の名前 = "支承"
         End Select
@@ -21,8 +21,8 @@ Module y_部材Module
     Public Function 部材種番号(ByVal buzai As String) As Integer
         Select Case buzai
             Case "コンクリート床版" : 部材種番号 = 0
-            Case "コンクリート下部工" : 部材種番号 = 1
-            Case "コンクリート桁" : 部材種番号 = 2
+            Case "コンクリート桁" : 部材種番号 = 1
+            Case "コンクリート下部工" : 部材種番号 = 2
             Case "鋼桁" : 部材種番号 = 3
             Case "支承" : 部材種番号 = 4
         End Select

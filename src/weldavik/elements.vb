@@ -254,9 +254,10 @@ Public Class elements
         End Set
     End Property
     ''' <summary>
-    ''' Reads depend on 上下. With "上" only indices 0, 2 and 3 return stored values, and with "下" only
-    ''' 1 and 4; the other indices read 0. Any other 上下, including unset, returns stored values. The
-    ''' comparison is exact, so "上 " with a trailing space is not filtered. The two masks are
+    ''' Reads depend on 上下. With "上" only indices 0, 1 and 3 (床版, 桁, 鋼桁) return stored values, and
+    ''' with "下" only 2 and 4 (下部工, 支承), in the member order of ModuleSimulation.部材; the other
+    ''' indices read 0. Any other 上下, including unset, returns stored values. The comparison is exact,
+    ''' so "上 " with a trailing space is not filtered. The two masks are
     ''' complementary: with the same stored counts, a "上" record and a "下" record read e.g. 3 and 0
     ''' at index 0, adding up to the unfiltered 3.
     ''' </summary>
@@ -267,16 +268,16 @@ Public Class elements
                 ' throwing.
                 Select Case index
                     Case 0 : Return int1(1, index)
-                    Case 1 : Return 0
-                    Case 2 : Return int1(1, index)
+                    Case 1 : Return int1(1, index)
+                    Case 2 : Return 0
                     Case 3 : Return int1(1, index)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case index
                     Case 0 : Return 0
-                    Case 1 : Return int1(1, index)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return int1(1, index)
                     Case 3 : Return 0
                     Case 4 : Return int1(1, index)
                 End Select
@@ -340,16 +341,16 @@ Public Class elements
             If (上下 = "上") Then
                 Select Case i
                     Case 0 : Return lon2(0, i, j)
-                    Case 1 : Return 0
-                    Case 2 : Return lon2(0, i, j)
+                    Case 1 : Return lon2(0, i, j)
+                    Case 2 : Return 0
                     Case 3 : Return lon2(0, i, j)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case i
                     Case 0 : Return 0
-                    Case 1 : Return lon2(0, i, j)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return lon2(0, i, j)
                     Case 3 : Return 0
                     Case 4 : Return lon2(0, i, j)
                 End Select
@@ -370,16 +371,16 @@ Public Class elements
             If (上下 = "上") Then
                 Select Case i
                     Case 0 : Return lon2(1, i, j)
-                    Case 1 : Return 0
-                    Case 2 : Return lon2(1, i, j)
+                    Case 1 : Return lon2(1, i, j)
+                    Case 2 : Return 0
                     Case 3 : Return lon2(1, i, j)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case i
                     Case 0 : Return 0
-                    Case 1 : Return lon2(1, i, j)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return lon2(1, i, j)
                     Case 3 : Return 0
                     Case 4 : Return lon2(1, i, j)
                 End Select
@@ -396,16 +397,16 @@ Public Class elements
             If (上下 = "上") Then
                 Select Case i
                     Case 0 : Return lon2(2, i, j)
-                    Case 1 : Return 0
-                    Case 2 : Return lon2(2, i, j)
+                    Case 1 : Return lon2(2, i, j)
+                    Case 2 : Return 0
                     Case 3 : Return lon2(2, i, j)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case i
                     Case 0 : Return 0
-                    Case 1 : Return lon2(2, i, j)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return lon2(2, i, j)
                     Case 3 : Return 0
                     Case 4 : Return lon2(2, i, j)
                 End Select
@@ -422,16 +423,16 @@ Public Class elements
             If (上下 = "上") Then
                 Select Case i
                     Case 0 : Return lon2(3, i, j)
-                    Case 1 : Return 0
-                    Case 2 : Return lon2(3, i, j)
+                    Case 1 : Return lon2(3, i, j)
+                    Case 2 : Return 0
                     Case 3 : Return lon2(3, i, j)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case i
                     Case 0 : Return 0
-                    Case 1 : Return lon2(3, i, j)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return lon2(3, i, j)
                     Case 3 : Return 0
                     Case 4 : Return lon2(3, i, j)
                 End Select
@@ -448,16 +449,16 @@ Public Class elements
             If (上下 = "上") Then
                 Select Case i
                     Case 0 : Return lon2(4, i, j)
-                    Case 1 : Return 0
-                    Case 2 : Return lon2(4, i, j)
+                    Case 1 : Return lon2(4, i, j)
+                    Case 2 : Return 0
                     Case 3 : Return lon2(4, i, j)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case i
                     Case 0 : Return 0
-                    Case 1 : Return lon2(4, i, j)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return lon2(4, i, j)
                     Case 3 : Return 0
                     Case 4 : Return lon2(4, i, j)
                 End Select
@@ -474,16 +475,16 @@ Public Class elements
             If (上下 = "上") Then
                 Select Case i
                     Case 0 : Return lon2(5, i, j)
-                    Case 1 : Return 0
-                    Case 2 : Return lon2(5, i, j)
+                    Case 1 : Return lon2(5, i, j)
+                    Case 2 : Return 0
                     Case 3 : Return lon2(5, i, j)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case i
                     Case 0 : Return 0
-                    Case 1 : Return lon2(5, i, j)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return lon2(5, i, j)
                     Case 3 : Return 0
                     Case 4 : Return lon2(5, i, j)
                 End Select
@@ -500,16 +501,16 @@ Public Class elements
             If (上下 = "上") Then
                 Select Case i
                     Case 0 : Return lon2(6, i, j)
-                    Case 1 : Return 0
-                    Case 2 : Return lon2(6, i, j)
+                    Case 1 : Return lon2(6, i, j)
+                    Case 2 : Return 0
                     Case 3 : Return lon2(6, i, j)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case i
                     Case 0 : Return 0
-                    Case 1 : Return lon2(6, i, j)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return lon2(6, i, j)
                     Case 3 : Return 0
                     Case 4 : Return lon2(6, i, j)
                 End Select
@@ -540,16 +541,16 @@ Public Class elements
             If (上下 = "上") Then
                 Select Case i
                     Case 0 : Return dob2(0, i, j)
-                    Case 1 : Return 0
-                    Case 2 : Return dob2(0, i, j)
+                    Case 1 : Return dob2(0, i, j)
+                    Case 2 : Return 0
                     Case 3 : Return dob2(0, i, j)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case i
                     Case 0 : Return 0
-                    Case 1 : Return dob2(0, i, j)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return dob2(0, i, j)
                     Case 3 : Return 0
                     Case 4 : Return dob2(0, i, j)
                 End Select
@@ -566,16 +567,16 @@ Public Class elements
             If (上下 = "上") Then
                 Select Case i
                     Case 0 : Return dob2(1, i, j)
-                    Case 1 : Return 0
-                    Case 2 : Return dob2(1, i, j)
+                    Case 1 : Return dob2(1, i, j)
+                    Case 2 : Return 0
                     Case 3 : Return dob2(1, i, j)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case i
                     Case 0 : Return 0
-                    Case 1 : Return dob2(1, i, j)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return dob2(1, i, j)
                     Case 3 : Return 0
                     Case 4 : Return dob2(1, i, j)
                 End Select
@@ -592,16 +593,16 @@ Public Class elements
             If (上下 = "上") Then
                 Select Case i
                     Case 0 : Return dob2(2, i, j)
-                    Case 1 : Return 0
-                    Case 2 : Return dob2(2, i, j)
+                    Case 1 : Return dob2(2, i, j)
+                    Case 2 : Return 0
                     Case 3 : Return dob2(2, i, j)
                     Case 4 : Return 0
                 End Select
             ElseIf (上下 = "下") Then
                 Select Case i
                     Case 0 : Return 0
-                    Case 1 : Return dob2(2, i, j)
-                    Case 2 : Return 0
+                    Case 1 : Return 0
+                    Case 2 : Return dob2(2, i, j)
                     Case 3 : Return 0
                     Case 4 : Return dob2(2, i, j)
                 End Select
