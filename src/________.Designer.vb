@@ -376,7 +376,6 @@ Partial Class シミュレーション
         Me.lbox既存テーブル.Name = "lbox既存テーブル"
         Me.lbox既存テーブル.Size = New System.Drawing.Size(208, 100)
         Me.lbox既存テーブル.TabIndex = 28
-        Me.lbox既存テーブル.ItemHeight = 12
         '
         'Label5
         '
@@ -392,7 +391,6 @@ Partial Class シミュレーション
         Me.lbox詳細.Name = "lbox詳細"
         Me.lbox詳細.Size = New System.Drawing.Size(208, 148)
         Me.lbox詳細.TabIndex = 30
-        Me.lbox詳細.ItemHeight = 12
         '
         'bt既存読込
         '
