@@ -90,6 +90,11 @@ Partial Public Class 最適修繕政策
         gp3.Enabled = False
     End Sub
 
+    Private Sub bt選択_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt選択.Click
+        Me.Hide()
+        fr選定.Show()
+    End Sub
+
     Private Sub rb平均_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb平均.CheckedChanged
         txd_4.Clear()
         txc_4.Clear()

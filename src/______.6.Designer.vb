@@ -639,5 +639,9 @@ Partial Public Class 最適修繕政策
         Call InitializeComponentPart7()
     End Sub
     Private Sub InitializeComponentPart2()
+        '
+        'Dc最適
+        '
+        Me.Dc最適.ConnectionString = "Provider = Microsoft.Jet.OLEDB.4.0;Data Source =C:\Program Files\BMS_1\data_source\dbams-o.mdb"
     End Sub
 End Class
