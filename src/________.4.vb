@@ -207,6 +207,8 @@ Partial Public Class シミュレーション
                             End If
                         Next i_kasho
                         抽出行列(i_print_unit) = remember
+                        ' A bridge is one unit here, whatever cb上下 shows.
+                        抽出単位数 = 0
 
                 End Select
 

@@ -75,7 +75,8 @@ Public Module 画面操作
     End Property
 
     Private Sub 監視_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles 監視.Tick
-        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+        ' The last opened first, so that a dialog or message box shown from a dialog is the one answered.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             If Not f.Visible OrElse Not f.Modal Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 表示された文.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
