@@ -183,9 +183,10 @@ Partial Public Class シミュレーション
         pre_term = term
         With シミュレーション優先順位
             .dv優先順位.Table = tb優先順位
-            .DataGrid1.DataSource = .dv優先順位
-            ' Only year 1 rows are shown at first.
+            ' Only year 1 rows are shown at first. The filter comes before the binding, so the grid
+            ' starts with those rows (Mono's DataGrid keeps the row count it was bound with).
             .dv優先順位.RowFilter = "年度='1'"
+            .DataGrid1.DataSource = .dv優先順位
             .ShowDialog()
         End With
     End Sub
