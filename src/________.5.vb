@@ -159,8 +159,9 @@ Partial Public Class シミュレーション
                 End If
             Next
             ' Rounds the Y axis up to the next leading digit. A peak of 347 gives y1 = 2 and
-            ' s_scale = 3, so the maximum is 400 with 4 divisions of 100. At least one year needs
-            ' a positive target count, since Log10 of zero is not finite.
+            ' s_scale = 3, so the maximum is 400 with 4 divisions of 100. A peak of 0 is raised to 1,
+            ' as in the cost chart, since Log10 of zero is not finite.
+            If 総部材数 = 0 Then 総部材数 = 1
             y1 = Int(System.Math.Log10(総部材数))
             s_scale = Int(総部材数 / (10 ^ y1))
             v_scale = Int(総部材数 / (10 ^ y1))

@@ -194,6 +194,15 @@ Public Class シミュレーション結果Tests
     End Sub
 
     <Fact>
+    Public Sub 実施状況は補修対象のない年ばかりでも図を作る()
+        ' As a one-year run narrowed to one part of a bridge may give: no target in any year.
+        Dim c As New AxMSChart20Lib.AxMSChart
+        GetType(シミュレーション).GetMethod("q", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(New シミュレーション, {c, New Integer(1) {}, New Integer(1) {}, 0, 1})
+        Assert.Equal(0.0, 点(c, 1, 1))
+        Assert.Equal(2.0, c.Plot.Axis(MSChart20Lib.VtChAxisId.VtChAxisIdY).ValueScale.Maximum)
+    End Sub
+
+    <Fact>
     Public Sub 優先順位は年ごとに全単位をグループ内の順位で並べCSVと表計算の形で出す()
         計算()
         Dim csv As String = Path.Combine(Environment.CurrentDirectory, "優先.csv")
