@@ -9,10 +9,10 @@ Partial Public Class 個別橋梁
     Private Sub 個別橋梁画面_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Each load needs a new DataSet, since データ読み取り adds named tables to it.
         ds = New DataSet
-        データ読み取り()
-        TabControl1.SelectedTab = TabPage1
         ' Doubling single quotes keeps a quote in the number inside the SQL literal.
         where句 = " WHERE 整理番号１='" & Replace(整番1, "'", "''") & "'"
+        データ読み取り()
+        TabControl1.SelectedTab = TabPage1
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
