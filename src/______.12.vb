@@ -213,7 +213,7 @@ Partial Public Class 点検履歴ペア
     Private Sub 点検履歴項目(ByRef member() As String, ByRef type() As String)
         Dim i As Integer = 0
 
-        member(i) = "整理番号1" : type(i) = "文字型"
+        member(i) = "整理番号１" : type(i) = "文字型"
         i = 1
         member(i) = "橋梁コード" : type(i) = "文字型"
         i = 2
@@ -225,11 +225,11 @@ Partial Public Class 点検履歴ペア
         i = 5
         member(i) = "点検調査年月日" : type(i) = "文字型"
         i = 6
-        member(i) = "部材区分C" : type(i) = "文字型"
+        member(i) = "部材区分Ｃ" : type(i) = "文字型"
         i = 7
         member(i) = "部材番号" : type(i) = "文字型"
         i = 8
-        member(i) = "損傷種類C" : type(i) = "文字型"
+        member(i) = "損傷種類Ｃ" : type(i) = "文字型"
         i = 9
         member(i) = "損傷度" : type(i) = "文字型"
 
@@ -268,6 +268,8 @@ Partial Public Class 点検履歴ペア
     End Sub
 
     Private Sub btclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btclose.Click
-        Me.Close()
+        ' fr推計 is the one instance the menus show again, so it is hidden, not closed.
+        Me.Hide()
+        frメニュー.Show()
     End Sub
 End Class

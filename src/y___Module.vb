@@ -137,9 +137,9 @@ Module y_部材Module
         ' be appended after this one.
         Select Case buzai
             Case "コンクリート床版" : 損傷形態抽出文 = "部材区分C='Dc'"
-            Case "コンクリート下部工" : 損傷形態抽出文 = "部材区分C='Pc' or 部材区分C='Ac'"
-            Case "コンクリート桁" : 損傷形態抽出文 = "部材区分C='Mc' or 部材区分C='Cc' or 部材区分C='Sc'"
-            Case "鋼桁" : 損傷形態抽出文 = "部材区分C='Ms' or 部材区分C='Cs' or 部材区分C='Ss' or 部材区分C='Sw' or 部材区分C='Lb'"
+            Case "コンクリート下部工" : 損傷形態抽出文 = "(部材区分C='Pc' or 部材区分C='Ac')"
+            Case "コンクリート桁" : 損傷形態抽出文 = "(部材区分C='Mc' or 部材区分C='Cc' or 部材区分C='Sc')"
+            Case "鋼桁" : 損傷形態抽出文 = "(部材区分C='Ms' or 部材区分C='Cs' or 部材区分C='Ss' or 部材区分C='Sw' or 部材区分C='Lb')"
             Case "支承" : 損傷形態抽出文 = "部材区分C='Bs' or 部材区分C='Br'"
         End Select
     End Function
