@@ -17,10 +17,10 @@ Partial Public Class 修繕政策選定
     ''' added by earlier edits.
     ''' </summary>
     Dim dt工法, dt最適 As DataTable
-    Dim dv4, dv3, dv2, dv1, dv最適 As DataView
+    Dim dv4 As New DataView, dv3 As New DataView, dv2 As New DataView, dv1 As New DataView, dv最適 As New DataView
     Dim strn, c1 As Integer
     Dim 橋梁名 As String
-    Dim nc As Integer
+    Dim nc As Integer = 4
     Dim dcode() As Integer
     Dim ds選定 As DataSet
     Dim dtグループ As DataTable

@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 Partial Public Class 修繕政策選定
 	Inherits System.Windows.Forms.Form
 #Region "モジュール"
-	Private Sub 修繕政策選定_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub 修繕政策選定_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		'選定 マトリックス非表示
 		pl指令.Visible = False : Me.gb選択.Enabled = False : tb表示.Enabled = False : bt終了.Enabled = False
 		ds選定 = New DataSet
@@ -123,7 +123,7 @@ Partial Public Class 修繕政策選定
 		cb_gr.Visible = True : cb_br.Visible = True : lbグループ.Visible = True : lb橋梁.Visible = True : bt一般化.Enabled = False
 	End Sub
 
-	Private Sub lt部材_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub lt部材_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lt部材.SelectedIndexChanged
 		Call r(lt部材.SelectedItem, cb損傷形態)
 		With lb対象部材
 			' Indexes must follow the item order of lt部材.
@@ -209,7 +209,7 @@ Partial Public Class 修繕政策選定
 					' throws.
 					dv最適.RowFilter = " 橋梁名='一般" & "' and 部材='" & lt部材.SelectedItem & "'" & "and 損傷形態='" & cb損傷形態.SelectedItem & "'"
 
-					' This narrows the grouping view to the bridge so that 橋梁ID and 最適化手法 can be
+					' This narrows the grouping view to the bridge so that 橋梁C and 最適化手法 can be
 					' read from Item(0).
 					dvグループ.RowFilter = " 橋梁名= '" & 橋梁名 & "'"
 
@@ -222,7 +222,7 @@ Partial Public Class 修繕政策選定
 					dr.Item("修繕１ID") = dv最適.Item(0).Item("修繕１ID")
 					dr.Item("劣化過程参照ID") = dv最適.Item(0).Item("劣化過程参照ID")
 					dr.Item("橋梁名") = cb_br.SelectedItem
-					dr.Item("橋梁ID") = dvグループ.Item(0).Item("橋梁ID")
+					dr.Item("橋梁ID") = dvグループ.Item(0).Item("橋梁C")
 					dr.Item("判定方法") = dvグループ.Item(0).Item("最適化手法")
 
 					dt最適.Rows.Add(dr)
@@ -283,7 +283,7 @@ Partial Public Class 修繕政策選定
 		' Selection stays locked until 解除 re-enables it.
 		gb選択.Enabled = False '対象部材選択再度可能（この場合、解除される）
 		Call ユーザー(cb4削除, cb3削除, cb2削除, cb1削除, bt4削除, bt3削除, bt2削除, bt1削除)
-		Call ユーザー(cb4追加, cb3追加, cb2追加, cb1追加, bt4削除, bt3削除, bt2削除, bt1削除)
+		Call ユーザー(cb4追加, cb3追加, cb2追加, cb1追加, bt4追加, bt3追加, bt2追加, bt1追加)
 		''''''''''''''''''''''''''''''''
 		'空白なら非表示・挿入処理拒否	'
 		''''''''''''''''''''''''''''''''
