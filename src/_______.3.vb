@@ -21,6 +21,7 @@ Partial Public Class 修繕政策選定
 		'----------------------------------------------------
 		'データセット（ds）にテーブルを抽出
 		'----------------------------------------------------
+		ds選定.Clear() '再度の開始で行が重ならないように
 		Dbグループ.Fill(ds選定, "グルーピング")
 		Db工法.Fill(ds選定, "修繕工法")
 		Db最適.Fill(ds選定, "最適修繕政策")
@@ -42,7 +43,7 @@ Partial Public Class 修繕政策選定
 		jmax = dtグループ.Rows.Count
 		ReDim array(jmax - 1)
 		cb_gr.Items.Clear() : cb_gr.Items.Add("全橋梁")
-		For i = 0 To jmax - 1 : array(i) = dvグループ.Item(i).Item("グループ") : Next
+		For i = 0 To jmax - 1 : array(i) = dtグループ.Rows(i).Item("グループ") : Next
 
 		' Each group name is added to cb_gr once. After adding array(i), later entries equal to it
 		' are overwritten with "Nothing" so they are skipped. For example, A,B,A,B gives 全橋梁,A,B.
@@ -335,10 +336,8 @@ Partial Public Class 修繕政策選定
 
 							r5 = dt最適.Rows(m)
 							r5.Delete()
-							' Only groupings are written here. The policy row deletion stays in
-							' dt最適 until Db最適.Update runs on 終了, and a discard restores it through
-							' RejectChanges.
-							Dbグループ.Update(ds選定, "グルーピング")
+							' The deletion is written to the database at once, as the message above says.
+							Db最適.Update(ds選定, "最適修繕政策")
 						Case Windows.Forms.DialogResult.Cancel : Exit Sub
 					End Select
 				Case Windows.Forms.DialogResult.Cancel : Exit Sub
