@@ -257,7 +257,7 @@ Partial Public Class 修繕政策選定
         Me.gb選択.Controls.Add(Me.lb対象部材)
         Me.gb選択.Location = New System.Drawing.Point(16, 72)
         Me.gb選択.Name = "gb選択"
-        Me.gb選択.Size = New System.Drawing.Size(920, 112)
+        Me.gb選択.Size = New System.Drawing.Size(920, 132)
         Me.gb選択.TabIndex = 2
         Me.gb選択.TabStop = False
         Me.gb選択.Text = "対象選択"
@@ -324,11 +324,10 @@ Partial Public Class 修繕政策選定
         '
         'lt部材
         '
-        Me.lt部材.ItemHeight = 12
         Me.lt部材.Items.AddRange(New Object() {"コンクリート床版", "コンクリート桁", "コンクリート下部工", "鋼桁", "支承"})
         Me.lt部材.Location = New System.Drawing.Point(376, 32)
         Me.lt部材.Name = "lt部材"
-        Me.lt部材.Size = New System.Drawing.Size(136, 64)
+        Me.lt部材.Size = New System.Drawing.Size(136, 88)
         Me.lt部材.TabIndex = 7
         '
         'Label2
@@ -362,7 +361,7 @@ Partial Public Class 修繕政策選定
         Me.tb表示.Controls.Add(Me.TabPage2)
         Me.tb表示.Controls.Add(Me.TabPage3)
         Me.tb表示.Controls.Add(Me.TabPage4)
-        Me.tb表示.Location = New System.Drawing.Point(16, 192)
+        Me.tb表示.Location = New System.Drawing.Point(16, 212)
         Me.tb表示.Name = "tb表示"
         Me.tb表示.SelectedIndex = 0
         Me.tb表示.Size = New System.Drawing.Size(920, 360)
@@ -665,7 +664,7 @@ Partial Public Class 修繕政策選定
         '修繕政策選定
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
-        Me.ClientSize = New System.Drawing.Size(952, 568)
+        Me.ClientSize = New System.Drawing.Size(952, 588)
         Me.Controls.Add(Me.gbスタート)
         Me.Controls.Add(Me.pl指令)
         Me.Controls.Add(Me.gb選択)
