@@ -153,7 +153,7 @@ Partial Public Class 点検
 #End Region
 
 #Region "分布表示"
-    Private Sub bt表示_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub bt表示_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt表示.Click
         ' An empty tx7_1 means totals have not been produced yet. The CInt calls below would
         ' fail on blank text boxes.
         If tx7_1.Text = "" Then
@@ -306,7 +306,7 @@ Partial Public Class 点検
 
 #Region "コンボ"
 
-    Private Sub cb部材タブ_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cb部材タブ_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb部材タブ.SelectedIndexChanged
         ' Changing the member invalidates the shown chart, and the damage-type list is rebuilt
         ' to suit the new member.
         ch分布.Visible = False
@@ -314,7 +314,7 @@ Partial Public Class 点検
         Call combo(cb部材タブ, cb要因)
     End Sub
 
-    Private Sub cb要因_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cb要因_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb要因.SelectedIndexChanged
         ch分布.Visible = False
     End Sub
 

@@ -202,6 +202,9 @@ Partial Class 点検
         Me.DataGrid1.Name = "DataGrid1"
         Me.DataGrid1.Size = New System.Drawing.Size(584, 296)
         Me.DataGrid1.TabIndex = 0
+        ' Not a tab stop: under Mono a DataGrid that gets the first focus and loses it before it has a
+        ' DataSource throws (DataGrid.OnLeave), which kept the screen from opening.
+        Me.DataGrid1.TabStop = False
         Me.DataGrid1.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1})
         '
         'DataGridTableStyle1
@@ -780,10 +783,373 @@ Partial Class 点検
         InitializeComponentPart6()
         InitializeComponentPart7()
     End Sub
-    Private Sub InitializeComponentPart3()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
+        '
+        'cb部材タブ
+        '
+        Me.cb部材タブ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cb部材タブ.ItemHeight = 12
+        Me.cb部材タブ.Location = New System.Drawing.Point(40, 56)
+        Me.cb部材タブ.Name = "cb部材タブ"
+        Me.cb部材タブ.Size = New System.Drawing.Size(120, 20)
+        Me.cb部材タブ.TabIndex = 150
+        '
+        'Label36
+        '
+        Me.Label36.Location = New System.Drawing.Point(8, 24)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(56, 20)
+        Me.Label36.TabIndex = 149
+        Me.Label36.Text = "部材"
+        '
+        'TabPage5
+        '
+        Me.TabPage5.Controls.Add(Me.tx7_7)
+        Me.TabPage5.Controls.Add(Me.Label49)
+        Me.TabPage5.Controls.Add(Me.tx7_6)
+        Me.TabPage5.Controls.Add(Me.Label48)
+        Me.TabPage5.Controls.Add(Me.tx7_1)
+        Me.TabPage5.Controls.Add(Me.Label46)
+        Me.TabPage5.Controls.Add(Me.tx7_5)
+        Me.TabPage5.Controls.Add(Me.tx7_4)
+        Me.TabPage5.Controls.Add(Me.Label44)
+        Me.TabPage5.Controls.Add(Me.Label45)
+        Me.TabPage5.Controls.Add(Me.tx7_3)
+        Me.TabPage5.Controls.Add(Me.tx7_2)
+        Me.TabPage5.Controls.Add(Me.Label12)
+        Me.TabPage5.Controls.Add(Me.Label43)
+        Me.TabPage5.Controls.Add(Me.Label47)
+        Me.TabPage5.Location = New System.Drawing.Point(4, 21)
+        Me.TabPage5.Name = "TabPage5"
+        Me.TabPage5.Size = New System.Drawing.Size(576, 247)
+        Me.TabPage5.TabIndex = 12
+        Me.TabPage5.Text = "総数"
+        '
+        'tx7_7
+        '
+        Me.tx7_7.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.tx7_7.Location = New System.Drawing.Point(432, 80)
+        Me.tx7_7.Name = "tx7_7"
+        Me.tx7_7.ReadOnly = True
+        Me.tx7_7.Size = New System.Drawing.Size(56, 19)
+        Me.tx7_7.TabIndex = 15
+        Me.tx7_7.Text = ""
+        Me.tx7_7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label49
+        '
+        Me.Label49.BackColor = System.Drawing.Color.OldLace
+        Me.Label49.Location = New System.Drawing.Point(296, 80)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(120, 20)
+        Me.Label49.TabIndex = 14
+        Me.Label49.Text = "径間数"
+        Me.Label49.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tx7_6
+        '
+        Me.tx7_6.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.tx7_6.Location = New System.Drawing.Point(432, 48)
+        Me.tx7_6.Name = "tx7_6"
+        Me.tx7_6.ReadOnly = True
+        Me.tx7_6.Size = New System.Drawing.Size(56, 19)
+        Me.tx7_6.TabIndex = 13
+        Me.tx7_6.Text = ""
+        Me.tx7_6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label48
+        '
+        Me.Label48.BackColor = System.Drawing.Color.OldLace
+        Me.Label48.Location = New System.Drawing.Point(296, 48)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(120, 20)
+        Me.Label48.TabIndex = 12
+        Me.Label48.Text = "橋面積"
+        Me.Label48.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tx7_1
+        '
+        Me.tx7_1.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.tx7_1.Location = New System.Drawing.Point(176, 48)
+        Me.tx7_1.Name = "tx7_1"
+        Me.tx7_1.ReadOnly = True
+        Me.tx7_1.Size = New System.Drawing.Size(56, 19)
+        Me.tx7_1.TabIndex = 3
+        Me.tx7_1.Text = ""
+        Me.tx7_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label46
+        '
+        Me.Label46.BackColor = System.Drawing.Color.OldLace
+        Me.Label46.Location = New System.Drawing.Point(40, 48)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(120, 20)
+        Me.Label46.TabIndex = 2
+        Me.Label46.Text = "コンクリート床版"
+        Me.Label46.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tx7_5
+        '
+        Me.tx7_5.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.tx7_5.Location = New System.Drawing.Point(176, 176)
+        Me.tx7_5.Name = "tx7_5"
+        Me.tx7_5.ReadOnly = True
+        Me.tx7_5.Size = New System.Drawing.Size(56, 19)
+        Me.tx7_5.TabIndex = 11
+        Me.tx7_5.Text = ""
+        Me.tx7_5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'tx7_4
+        '
+        Me.tx7_4.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.tx7_4.Location = New System.Drawing.Point(176, 144)
+        Me.tx7_4.Name = "tx7_4"
+        Me.tx7_4.ReadOnly = True
+        Me.tx7_4.Size = New System.Drawing.Size(56, 19)
+        Me.tx7_4.TabIndex = 9
+        Me.tx7_4.Text = ""
+        Me.tx7_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label44
+        '
+        Me.Label44.BackColor = System.Drawing.Color.OldLace
+        Me.Label44.Location = New System.Drawing.Point(40, 176)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(120, 20)
+        Me.Label44.TabIndex = 10
+        Me.Label44.Text = "支承"
+        Me.Label44.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label45
+        '
+        Me.Label45.BackColor = System.Drawing.Color.OldLace
+        Me.Label45.Location = New System.Drawing.Point(40, 144)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(120, 20)
+        Me.Label45.TabIndex = 8
+        Me.Label45.Text = "鋼桁"
+        Me.Label45.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tx7_3
+        '
+        Me.tx7_3.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.tx7_3.Location = New System.Drawing.Point(176, 112)
+        Me.tx7_3.Name = "tx7_3"
+        Me.tx7_3.ReadOnly = True
+        Me.tx7_3.Size = New System.Drawing.Size(56, 19)
+        Me.tx7_3.TabIndex = 7
+        Me.tx7_3.Text = ""
+        Me.tx7_3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'tx7_2
+        '
+        Me.tx7_2.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.tx7_2.Location = New System.Drawing.Point(176, 80)
+        Me.tx7_2.Name = "tx7_2"
+        Me.tx7_2.ReadOnly = True
+        Me.tx7_2.Size = New System.Drawing.Size(56, 19)
+        Me.tx7_2.TabIndex = 5
+        Me.tx7_2.Text = ""
+        Me.tx7_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label12
+        '
+        Me.Label12.BackColor = System.Drawing.Color.OldLace
+        Me.Label12.Location = New System.Drawing.Point(40, 112)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(120, 20)
+        Me.Label12.TabIndex = 6
+        Me.Label12.Text = "コンクリート下部工"
+        Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label43
+        '
+        Me.Label43.BackColor = System.Drawing.Color.OldLace
+        Me.Label43.Location = New System.Drawing.Point(40, 80)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(120, 20)
+        Me.Label43.TabIndex = 4
+        Me.Label43.Text = "コンクリート桁"
+        Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label47
+        '
+        Me.Label47.Location = New System.Drawing.Point(176, 16)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(56, 20)
+        Me.Label47.TabIndex = 1
+        Me.Label47.Text = "総数"
+        Me.Label47.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb橋梁名
+        '
+        Me.lb橋梁名.Font = New System.Drawing.Font("MS UI Gothic", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lb橋梁名.Location = New System.Drawing.Point(184, 256)
+        Me.lb橋梁名.Name = "lb橋梁名"
+        Me.lb橋梁名.Size = New System.Drawing.Size(584, 32)
+        Me.lb橋梁名.TabIndex = 151
+        Me.lb橋梁名.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
     End Sub
-    Private Sub InitializeComponentPart4()
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart4()
+        '
+        'Db2E031
+        '
+        Me.Db2E031.SelectCommand = Me.OleDbSelectCommand2
+        '
+        'Dc2E031
+        '
+        Me.Dc2E031.ConnectionString = "Provider = Microsoft.Jet.OLEDB.4.0;Data Source =C:\Program Files\BMS_1\data_source\inspection.mdb"
+        '
+        'OleDbSelectCommand2
+        '
+        Me.OleDbSelectCommand2.CommandText = "SELECT 整理番号１, 橋梁コード, 橋梁名称, 径間番号, 大分類, 点検調査年月日, 部材区分Ｃ, 部材番号, 損傷種類Ｃ, 損傷度 FR" & _
+            "OM E031橋梁部材損傷"
+        Me.OleDbSelectCommand2.Connection = Me.Dc2E031
+        '
+        'Db2グルーピング
+        '
+        Me.Db2グルーピング.SelectCommand = Me.OleDbSelectCommand1
+        Me.Db2グルーピング.UpdateCommand = Me.OleDbUpdateCommand1
+        '
+        'Dc2グルーピング
+        '
+        Me.Dc2グルーピング.ConnectionString = "Provider = Microsoft.Jet.OLEDB.4.0;Data Source =C:\Program Files\BMS_1\data_source\dbams-o.mdb"
+        '
+        'OleDbSelectCommand1
+        '
+        Me.OleDbSelectCommand1.CommandText = "SELECT DB管理番号, [グループ], コ下ひび1, コ下ひび2, コ下ひび3, コ下ひび4, コ下総数, コ下長" & _
+            "さ, コ下剥離1, コ下剥離2, コ下剥離3, コ下剥離4, コ下面積, コ桁ひび1, コ桁ひび2, コ桁ひび3" & _
+            ", コ桁ひび4, コ桁総数, コ桁長さ, コ桁剥離1, コ桁剥離2, コ桁剥離3, コ桁剥離4, コ桁面積, コ" & _
+            "床ひび1, コ床ひび2, コ床ひび3, コ床ひび4, コ床総数, コ床長さ, コ床剥離1, コ床剥離2, コ床剥" & _
+            "離3, コ床剥離4, コ床面積, コ床遊離1, コ床遊離2, コ床遊離3, コ床遊離4, 橋面積, 橋梁C, 橋梁名" & _
+            ", 径間数, 径間番号, 鋼桁亀裂1, 鋼桁亀裂2, 鋼桁亀裂3, 鋼桁亀裂4, 鋼桁総数, 鋼桁長さ, 鋼桁" & _
+            "塗装1, 鋼桁塗装2, 鋼桁塗装3, 鋼桁塗装4, 鋼桁腐食1, 鋼桁腐食2, 鋼桁腐食3, 鋼桁腐食4, 鋼桁" & _
+            "面積, 再調達価額, 最適化手法, 支承1, 支承2, 支承3, 支承4, 支承総数, 支承長さ, 支承面積, 整" & _
+            "理番号１, 整理番号２, 整理番号３, 特記事項, 予備値１, 予備値２, 予備値３, 予備値４, 予備値５ F" & _
+            "ROM [グルーピング]"
+        Me.OleDbSelectCommand1.Connection = Me.Dc2グルーピング
+        '
+        'OleDbUpdateCommand1
+        '
+        Me.OleDbUpdateCommand1.CommandText = "UPDATE [グルーピング] SET DB管理番号 = ?, [グループ] = ?, コ下ひび1 = ?, コ下ひび2 = ?, コ下ひび" & _
+            "3 = ?, コ下ひび4 = ?, コ下総数 = ?, コ下長さ = ?, コ下剥離1 = ?, コ下剥離2 = ?, コ下剥離3 = ?, " & _
+            "コ下剥離4 = ?, コ下面積 = ?, コ桁ひび1 = ?, コ桁ひび2 = ?, コ桁ひび3 = ?, コ桁ひび4 = ?, コ桁" & _
+            "総数 = ?, コ桁長さ = ?, コ桁剥離1 = ?, コ桁剥離2 = ?, コ桁剥離3 = ?, コ桁剥離4 = ?, コ桁面積 =" & _
+            " ?, コ床ひび1 = ?, コ床ひび2 = ?, コ床ひび3 = ?, コ床ひび4 = ?, コ床総数 = ?, コ床長さ = ?, コ" & _
+            "床剥離1 = ?, コ床剥離2 = ?, コ床剥離3 = ?, コ床剥離4 = ?, コ床面積 = ?, コ床遊離1 = ?, コ床遊" & _
+            "離2 = ?, コ床遊離3 = ?, コ床遊離4 = ?, 橋面積 = ?, 橋梁C = ?, 橋梁名 = ?, 径間数 = ?, 径間番" & _
+            "号 = ?, 鋼桁亀裂1 = ?, 鋼桁亀裂2 = ?, 鋼桁亀裂3 = ?, 鋼桁亀裂4 = ?, 鋼桁総数 = ?, 鋼桁長さ" & _
+            " = ?, 鋼桁塗装1 = ?, 鋼桁塗装2 = ?, 鋼桁塗装3 = ?, 鋼桁塗装4 = ?, 鋼桁腐食1 = ?, 鋼桁腐食2 " & _
+            "= ?, 鋼桁腐食3 = ?, 鋼桁腐食4 = ?, 鋼桁面積 = ?, 再調達価額 = ?, 最適化手法 = ?, 支承1 = ?, " & _
+            "支承2 = ?, 支承3 = ?, 支承4 = ?, 支承総数 = ?, 支承長さ = ?, 支承面積 = ?, 整理番号１ = ?, 整" & _
+            "理番号２ = ?, 整理番号３ = ?, 特記事項 = ?, 予備値１ = ?, 予備値２ = ?, 予備値３ = ?, 予備値４ " & _
+            "= ?, 予備値５ = ? WHERE (DB管理番号 = ?)"
+        Me.OleDbUpdateCommand1.Connection = Me.Dc2グルーピング
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("DB管理番号", System.Data.OleDb.OleDbType.[Double], 0, "DB管理番号"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("グループ", System.Data.OleDb.OleDbType.VarWChar, 255, "グループ"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下ひび1", System.Data.OleDb.OleDbType.[Double], 0, "コ下ひび1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下ひび2", System.Data.OleDb.OleDbType.[Double], 0, "コ下ひび2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下ひび3", System.Data.OleDb.OleDbType.[Double], 0, "コ下ひび3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下ひび4", System.Data.OleDb.OleDbType.[Double], 0, "コ下ひび4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下総数", System.Data.OleDb.OleDbType.[Double], 0, "コ下総数"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下長さ", System.Data.OleDb.OleDbType.[Double], 0, "コ下長さ"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下剥離1", System.Data.OleDb.OleDbType.[Double], 0, "コ下剥離1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下剥離2", System.Data.OleDb.OleDbType.[Double], 0, "コ下剥離2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下剥離3", System.Data.OleDb.OleDbType.[Double], 0, "コ下剥離3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下剥離4", System.Data.OleDb.OleDbType.[Double], 0, "コ下剥離4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ下面積", System.Data.OleDb.OleDbType.[Double], 0, "コ下面積"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁ひび1", System.Data.OleDb.OleDbType.[Double], 0, "コ桁ひび1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁ひび2", System.Data.OleDb.OleDbType.[Double], 0, "コ桁ひび2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁ひび3", System.Data.OleDb.OleDbType.[Double], 0, "コ桁ひび3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁ひび4", System.Data.OleDb.OleDbType.[Double], 0, "コ桁ひび4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁総数", System.Data.OleDb.OleDbType.[Double], 0, "コ桁総数"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁長さ", System.Data.OleDb.OleDbType.[Double], 0, "コ桁長さ"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁剥離1", System.Data.OleDb.OleDbType.[Double], 0, "コ桁剥離1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁剥離2", System.Data.OleDb.OleDbType.[Double], 0, "コ桁剥離2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁剥離3", System.Data.OleDb.OleDbType.[Double], 0, "コ桁剥離3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁剥離4", System.Data.OleDb.OleDbType.[Double], 0, "コ桁剥離4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ桁面積", System.Data.OleDb.OleDbType.[Double], 0, "コ桁面積"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床ひび1", System.Data.OleDb.OleDbType.[Double], 0, "コ床ひび1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床ひび2", System.Data.OleDb.OleDbType.[Double], 0, "コ床ひび2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床ひび3", System.Data.OleDb.OleDbType.[Double], 0, "コ床ひび3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床ひび4", System.Data.OleDb.OleDbType.[Double], 0, "コ床ひび4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床総数", System.Data.OleDb.OleDbType.[Double], 0, "コ床総数"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床長さ", System.Data.OleDb.OleDbType.[Double], 0, "コ床長さ"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床剥離1", System.Data.OleDb.OleDbType.[Double], 0, "コ床剥離1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床剥離2", System.Data.OleDb.OleDbType.[Double], 0, "コ床剥離2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床剥離3", System.Data.OleDb.OleDbType.[Double], 0, "コ床剥離3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床剥離4", System.Data.OleDb.OleDbType.[Double], 0, "コ床剥離4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床面積", System.Data.OleDb.OleDbType.[Double], 0, "コ床面積"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床遊離1", System.Data.OleDb.OleDbType.[Double], 0, "コ床遊離1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床遊離2", System.Data.OleDb.OleDbType.[Double], 0, "コ床遊離2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床遊離3", System.Data.OleDb.OleDbType.[Double], 0, "コ床遊離3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("コ床遊離4", System.Data.OleDb.OleDbType.[Double], 0, "コ床遊離4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("橋面積", System.Data.OleDb.OleDbType.[Double], 0, "橋面積"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("橋梁C", System.Data.OleDb.OleDbType.VarWChar, 255, "橋梁C"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("橋梁名", System.Data.OleDb.OleDbType.VarWChar, 255, "橋梁名"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("径間数", System.Data.OleDb.OleDbType.[Double], 0, "径間数"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("径間番号", System.Data.OleDb.OleDbType.VarWChar, 255, "径間番号"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁亀裂1", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁亀裂1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁亀裂2", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁亀裂2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁亀裂3", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁亀裂3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁亀裂4", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁亀裂4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁総数", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁総数"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁長さ", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁長さ"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁塗装1", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁塗装1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁塗装2", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁塗装2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁塗装3", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁塗装3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁塗装4", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁塗装4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁腐食1", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁腐食1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁腐食2", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁腐食2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁腐食3", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁腐食3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁腐食4", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁腐食4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("鋼桁面積", System.Data.OleDb.OleDbType.[Double], 0, "鋼桁面積"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("再調達価額", System.Data.OleDb.OleDbType.[Double], 0, "再調達価額"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("最適化手法", System.Data.OleDb.OleDbType.VarWChar, 255, "最適化手法"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("支承1", System.Data.OleDb.OleDbType.[Double], 0, "支承1"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("支承2", System.Data.OleDb.OleDbType.[Double], 0, "支承2"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("支承3", System.Data.OleDb.OleDbType.[Double], 0, "支承3"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("支承4", System.Data.OleDb.OleDbType.[Double], 0, "支承4"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("支承総数", System.Data.OleDb.OleDbType.[Double], 0, "支承総数"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("支承長さ", System.Data.OleDb.OleDbType.[Double], 0, "支承長さ"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("支承面積", System.Data.OleDb.OleDbType.[Double], 0, "支承面積"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("整理番号１", System.Data.OleDb.OleDbType.VarWChar, 255, "整理番号１"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("整理番号２", System.Data.OleDb.OleDbType.VarWChar, 255, "整理番号２"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("整理番号３", System.Data.OleDb.OleDbType.VarWChar, 255, "整理番号３"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("特記事項", System.Data.OleDb.OleDbType.VarWChar, 255, "特記事項"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("予備値１", System.Data.OleDb.OleDbType.VarWChar, 255, "予備値１"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("予備値２", System.Data.OleDb.OleDbType.VarWChar, 255, "予備値２"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("予備値３", System.Data.OleDb.OleDbType.VarWChar, 255, "予備値３"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("予備値４", System.Data.OleDb.OleDbType.[Double], 0, "予備値４"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("予備値５", System.Data.OleDb.OleDbType.[Double], 0, "予備値５"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_DB管理番号", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DB管理番号", System.Data.DataRowVersion.Original, Nothing))
     End Sub
-    Private Sub InitializeComponentPart5()
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart5()
+        '
+        'Db2E011
+        '
+        Me.Db2E011.SelectCommand = Me.OleDbSelectCommand3
+        '
+        'OleDbSelectCommand3
+        '
+        Me.OleDbSelectCommand3.CommandText = "SELECT 整理番号１, 整理番号２, 径間番号, 部材区分, 部材番号 FROM E011橋梁部材番号図"
+        Me.OleDbSelectCommand3.Connection = Me.Dc2E031
+        '
+        'Db2D015
+        '
+        Me.Db2D015.SelectCommand = Me.OleDbSelectCommand4
+        '
+        'Dc2D015
+        '
+        Me.Dc2D015.ConnectionString = "Provider = Microsoft.Jet.OLEDB.4.0;Data Source =C:\Program Files\BMS_1\data_source\MICHI.mdb"
+        '
+        'OleDbSelectCommand4
+        '
+        Me.OleDbSelectCommand4.CommandText = "SELECT 処理区分, 整理番号, 主桁主構本数, 主桁主構間隔, 主桁主構高さ, 事務所, 事務所Ｃ, 分割区" & _
+            "分, 分割区分Ｃ, 整理番号１, 整理番号２, 整理番号３, 材料区分, 材料区分Ｃ, 桁形式区分, 桁形式区分Ｃ, 構" & _
+            "造体番号, 構造形式, 構造形式Ｃ, [橋梁コード] FROM D015橋梁上部工"
+        Me.OleDbSelectCommand4.Connection = Me.Dc2D015
     End Sub
 End Class

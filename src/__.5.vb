@@ -13,7 +13,7 @@ Partial Public Class 点検
 
     End Sub
 
-    Private Sub bt開始_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub bt開始_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt開始.Click
         ' A new DataSet on each start replaces the tables from any earlier run, and b_data is
         ' rebuilt from them.
         ds点検 = New DataSet
@@ -304,7 +304,7 @@ Partial Public Class 点検
 
     End Sub
 
-    Private Sub rbMICHI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbMICHI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbMICHI.Click
         ' An empty filter shows every damage record again.
         dvE031.RowFilter = ""
         cb部材.Items.Clear()
@@ -313,7 +313,7 @@ Partial Public Class 点検
 
     End Sub
 
-    Private Sub rb集計_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rb集計_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb集計.Click
         Call combo_fill(False, cb_br, cb部材タブ)
         cb要因.Items.Clear()
         lb橋梁名.Visible = False

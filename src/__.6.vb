@@ -1,7 +1,7 @@
 Partial Public Class 点検
     Inherits System.Windows.Forms.Form
 
-    Private Sub bt集計_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub bt集計_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt集計.Click
         '橋梁クラスへの代入処理
         '------------------------
         Dim bl_menu As Boolean = True
@@ -21,8 +21,11 @@ Partial Public Class 点検
                 f.ShowDialog()
                 If blキャンセル = True Then Exit Sub
                 If bl部分更新 = False Then
-                    ' Fill adds rows to the tables already in ds点検, so repeated runs append to
-                    ' whatever those tables already hold.
+                    ' Fill adds rows to the tables already in ds点検, so the tables of an earlier
+                    ' full update are emptied first.
+                    For Each dt As DataTable In New DataTable() {dtE011, dtD010, dtD015, dtD016, dt数量}
+                        dt.Clear()
+                    Next
                     Db2E011.Fill(ds点検, "E011橋梁部材番号図")
                     dtE011 = ds点検.Tables("E011橋梁部材番号図")
                     Db2D010.Fill(ds点検, "D010橋梁基本")
@@ -202,10 +205,6 @@ Partial Public Class 点検
 
                         End With
                     Next
-                    dvE011.Dispose()
-                    dvD010.Dispose()
-                    dvD015.Dispose()
-                    dvD016.Dispose()
                 Else '部分更新
                     ' dvE031 must already be bound to its table, since this branch fills nothing.
                     Dim bd As weldavik.b_data
@@ -556,7 +555,7 @@ Partial Public Class 点検
                 名称 = "コンクリート下部工"
             Case "鋼桁"
                 名称 = "鋼上部工"
-            Case "その他"
+            Case "支承"
                 名称 = "付属"
         End Select
     End Function

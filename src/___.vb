@@ -192,7 +192,7 @@ Public Class 補正値
         End With
     End Sub
 
-    Private Sub ck径間数_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ck径間数_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ck径間数.CheckedChanged
         Select Case ck径間数.Checked
             Case False
                 tx7_3.Text = 1
