@@ -100,6 +100,10 @@ Public Class 親
     ''' Closing the window directly exits without the confirmation that the exit menu asks for.
     ''' </summary>
     Private Sub 親_closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        ' Application.Exit closes this window again; Mono, unlike .NET, does not stop that repeat.
+        Static 終了中 As Boolean
+        If 終了中 Then Exit Sub
+        終了中 = True
         Application.Exit()
 
     End Sub
