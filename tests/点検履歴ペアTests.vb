@@ -21,24 +21,27 @@ Public Class 点検履歴ペアTests
             "('20001','0901','試験橋','1','ＲＣ床版','20000401','Dc','0101',14,4),('20001','0901','試験橋','1','ＲＣ床版','20050401','Dc','0101',14,3)," &
             "('20001','0901','試験橋','1','ＲＣ床版','20100701','Dc','0101',14,2),('20001','0901','試験橋','2','コンクリート下部工','20010401','Pc','0201',8,4)," &
             "('20001','0901','試験橋','2','コンクリート下部工','20060401','Pc','0201',8,5),('20001','0901','試験橋','2','コンクリート下部工','20110101','Pc','0201',8,3)")
+        ' Made as Module6 makes fr推計: its Load runs once per instance, and the menus may have shown fr推計 already.
+        Dim f As New 点検履歴ペア
         予約()
-        fr推計.Show()
-        With fr推計
+        f.Show()
+        With f
             Assert.Equal("2", .lb_data.Text)
-            Assert.Equal({"2>3 5", "3>4 5.25"}, ペア(fr推計))
+            Assert.Equal({"2>3 5", "3>4 5.25"}, ペア(f))
             ' Only the pier's code 8 counts, not every Pc record.
-            .cb部材.SelectedIndex = 1
+            .cb部材.SelectedIndex = 2
             Assert.Equal("0", .lb_data.Text)
             .cb損傷.SelectedIndex = 1
-            Assert.Equal({"1>3 4.75"}, ペア(fr推計))
+            Assert.Equal({"1>3 4.75"}, ペア(f))
             Assert.Equal(0, 表示された文.Count)
 
             ' Closed and opened again from the menu, it shows the same pairs without reading again.
             .btclose.PerformClick()
-            fr推計.Show()
+            f.Show()
             Assert.Equal("1", .lb_data.Text)
             Assert.Equal(0, 表示された文.Count)
         End With
+        f.Close()
     End Sub
 
     <Fact>
