@@ -10,6 +10,8 @@ for sql in data_source/*.sql; do
   mdb="$data/$(basename "${sql%.sql}").mdb"
   [ -f "$mdb" ] || sqlite3 "$mdb" < "$sql"
 done
+# The saved result that simChart.sql ships has its details in data_source/simulation/.
+[ "$data" = "$PWD/data_source" ] || cp -n data_source/simulation/*.txt "$data/simulation/"
 exe="$PWD/src/bin/Debug/net48/BMSfin.exe"
 [ -f "$exe" ] || dotnet build src
 mkdir -p "run/C:/Program Files/BMS_1"
