@@ -617,6 +617,13 @@ Partial Public Class シミュレーション
                         年 = term
                         ReDim 割合(グループ数)
                         ReDim 年次予算(term, グループ数)
+                        ' The same defaults as above, so that step 1 of the wizard has ratios to split by.
+                        For k As Integer = 0 To term
+                            For j1 As Integer = 0 To グループ数
+                                年次予算(k, j1) = 10000
+                                割合(j1) = 10
+                            Next
+                        Next
 
                         フォーム = New グループ予算制約
                         フォーム.ShowDialog()

@@ -195,6 +195,20 @@ Public Class シミュレーションTests
     End Sub
 
     <Fact>
+    Public Sub 予算を決めずに計算すると既定の比率から予算を決め直させる()
+        データ()
+        Dim f As シミュレーション = 開く()
+        f.tb_term.Text = "2"
+        f.tb_cycle.Text = "1"
+        シミュレーション.年 = 0
+        予約(DialogResult.OK, 予算(100, 0, 10, 1, 0, 50))
+        f.bt_s_cul.PerformClick()
+        Assert.Equal("予算制約を設定し直してください。", 表示された文(0))
+        Assert.Equal(50.0, シミュレーション.年次予算(2, 1))
+        Assert.Equal("計算終了", f.stb状態.Text)
+    End Sub
+
+    <Fact>
     Public Sub 計算は各制約で結果まで走り部材数を保ち予算を超えず政策の費用で数える()
         データ()
         Dim f As シミュレーション = 開く()
