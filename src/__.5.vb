@@ -150,15 +150,12 @@ Partial Public Class 点検
                     .鋼桁(4, 1) = dtグルーピング.Rows(i).Item("鋼桁腐食1")
 
 
-                    ' Slots 1 and 2 of the crack row are set to 0, not read; b_data_update writes
-                    ' them to 鋼桁亀裂4 and 鋼桁亀裂3.
-                    .鋼桁(1, 2) = 0
-                    .鋼桁(2, 2) = 0
+                    .鋼桁(1, 2) = dtグルーピング.Rows(i).Item("鋼桁亀裂4")
+                    .鋼桁(2, 2) = dtグルーピング.Rows(i).Item("鋼桁亀裂3")
                     .鋼桁(3, 2) = dtグルーピング.Rows(i).Item("鋼桁亀裂2")
                     .鋼桁(4, 2) = dtグルーピング.Rows(i).Item("鋼桁亀裂1")
 
-                    ' Slot 1 is set to 0, not read; b_data_update writes it to 支承4.
-                    .支承(1, 0) = 0
+                    .支承(1, 0) = dtグルーピング.Rows(i).Item("支承4")
                     .支承(2, 0) = dtグルーピング.Rows(i).Item("支承3")
                     .支承(3, 0) = dtグルーピング.Rows(i).Item("支承2")
                     .支承(4, 0) = dtグルーピング.Rows(i).Item("支承1")

@@ -11,7 +11,7 @@ Public Class 点検Tests
     Private Sub 開始()
         データフォルダ()
         実行("dbams-o.mdb", "DELETE FROM グルーピング WHERE DB管理番号 = 2; " &
-             "UPDATE グルーピング SET コ床ひび4 = 2, コ床ひび3 = 1, コ床遊離2 = 3, コ床総数 = 7, 鋼桁腐食1 = 1 WHERE DB管理番号 = 0; " &
+             "UPDATE グルーピング SET コ床ひび4 = 2, コ床ひび3 = 1, コ床遊離2 = 3, コ床総数 = 7, 鋼桁腐食1 = 1, 鋼桁亀裂4 = 2, 鋼桁亀裂3 = 1, 支承4 = 2 WHERE DB管理番号 = 0; " &
              "UPDATE グルーピング SET コ下総数 = 0 WHERE DB管理番号 = 1")
         実行("inspection.mdb", "DELETE FROM E031橋梁部材損傷; INSERT INTO E031橋梁部材損傷 VALUES " &
              "('10001', '0101', '青葉橋', '1', 'ＲＣ床版', '20110621', 'Dc', '0101', 14, 4), " &
@@ -171,6 +171,8 @@ Public Class 点検Tests
         m.cb_br.SelectedItem = "青葉橋"
         m.bt選択.PerformClick()
         Assert.Equal("2", m.t_1_1_1.Text)
+        ' The counts saved to グルーピング come back at 開始, those at Ⅳ and Ⅲ of 鋼桁 亀裂 and 支承 too.
+        Assert.Equal({"2", "1", "2"}, {m.t_4_3_1.Text, m.t_4_3_2.Text, m.t_5_1_1.Text})
         m.t_1_1_1.Text = "5"
         予約(DialogResult.OK)
         m.bt更新.PerformClick()
