@@ -47,6 +47,9 @@ Partial Public Class 点検履歴ペア
         Me.DataGrid2.Name = "DataGrid2"
         Me.DataGrid2.Size = New System.Drawing.Size(384, 264)
         Me.DataGrid2.TabIndex = 1
+        ' Not a tab stop: under Mono a DataGrid that loses the focus before it has a DataSource throws
+        ' (DataGrid.OnLeave), as after Cancel on replacing 仮点検履歴.
+        Me.DataGrid2.TabStop = False
         '
         'cb部材
         '

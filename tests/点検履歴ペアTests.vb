@@ -53,6 +53,8 @@ Public Class 点検履歴ペアTests
         f.Show()
         Assert.Contains("仮点検履歴テーブルは存在します．上書きしまか？", 表示された文)
         Assert.Null(f.DataGrid2.DataSource)
+        ' The focus leaves the grid that has no data source.
+        f.cb部材.Focus()
         Assert.Equal(1L, 値("hazardsample.mdb", "SELECT COUNT(*) FROM 仮点検履歴"))
         f.Close()
 
