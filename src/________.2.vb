@@ -391,10 +391,9 @@ Partial Public Class シミュレーション
         Dim icycle As Integer
         ' This must be at least 1, because 後処理 divides by it.
         Ncycle = CInt(tb_cycle.Text)           'シミュレーション回数
-        term = CInt(tb_term.Text)
 
 
-        If Not 条件確認(term) Then Exit Sub
+        If Not 条件確認() Then Exit Sub
 
         lb_p.Visible = False
         lb_penalty.Visible = False
@@ -561,7 +560,15 @@ Partial Public Class シミュレーション
 
 
     End Sub
-    Private Function 条件確認(ByVal term As Integer) As Boolean
+    ' The term is read here, once it is known not to be empty.
+    Private Function 条件確認() As Boolean
+
+        If tb_term.Text = "" Then
+            MessageBox.Show("シミュレーション期間を設定してください．")
+            Exit Function
+
+        End If
+        term = CInt(tb_term.Text)
 
         If blreserve = False Then
 
@@ -656,12 +663,6 @@ Partial Public Class シミュレーション
             For i = 0 To term
                 状態制約(i) = CSng(tx指定損傷度.Text)
             Next
-
-        End If
-
-        If tb_term.Text = "" Then
-            MessageBox.Show("シミュレーション期間を設定してください．")
-            Exit Function
 
         End If
 

@@ -276,6 +276,12 @@ Public Class シミュレーションTests
         f.bt_s_cul.PerformClick()
         Assert.Equal({"前回の結果が保存されていません。シミュレーションを続けてよろしいですか？"}, 表示された文)
         Assert.Equal("", f.stb状態.Text)
+        ' An empty term stops it with its message.
+        f.tb_term.Text = ""
+        予約()
+        f.bt_s_cul.PerformClick()
+        Assert.Equal({"シミュレーション期間を設定してください．"}, 表示された文)
+        Assert.Equal("", f.stb状態.Text)
     End Sub
 
     <Fact>
