@@ -60,6 +60,8 @@ Partial Public Class 補修候補結果
 
         ' 1 is DialogResult.OK, so cancelling the print dialog prints nothing.
         If rtn = 1 Then '印刷を中止したかどうかを判定
+            ' Mono keeps 印刷プレビュー's controller on the document, which would print into a preview again.
+            PDocument.PrintController = New System.Drawing.Printing.StandardPrintController
             PDocument.Print()
         End If
 

@@ -47,6 +47,8 @@ Public Class 経年的費消費用
         ' PPrint is bound to PDocument, so the printer chosen here is used; on cancel nothing
         ' prints.
         If PPrint.ShowDialog() = DialogResult.OK Then
+            ' Mono keeps 印刷プレビュー's controller on the document, which would print into a preview again.
+            PDocument.PrintController = New System.Drawing.Printing.StandardPrintController
             PDocument.Print()
         End If
     End Sub

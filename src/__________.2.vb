@@ -33,6 +33,8 @@ Public Class 会計シミュレーション
 
         If PPrint.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Printing happens only after OK; cancelling prints nothing.
+            ' Mono keeps 印刷プレビュー's controller on the document, which would print into a preview again.
+            PDocument.PrintController = New System.Drawing.Printing.StandardPrintController
             PDocument.Print()
         End If
     End Sub

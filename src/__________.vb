@@ -40,6 +40,8 @@ Public Class シミュレーション結果
         R = PPrint.ShowDialog
         If R = DialogResult.OK Then
             ' Printing starts only after OK, using the printer chosen in PPrint.
+            ' Mono keeps 印刷プレビュー's controller on the document, which would print into a preview again.
+            PDocument.PrintController = New System.Drawing.Printing.StandardPrintController
             PDocument.Print()
         Else
             Exit Sub
