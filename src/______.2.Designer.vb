@@ -626,12 +626,12 @@ Partial Public Class 修繕政策選定
         '
         'OleDbSelectCommand3
         '
-        Me.OleDbSelectCommand3.CommandText = "SELECT ID, 橋梁ID, 橋梁名, 部材, 損傷形態, 修繕１ID, 修繕２ID, 修繕３ID, 修繕４ID, 劣化過程参照ID, 判定方法 FROM 最適修繕政策"
+        Me.OleDbSelectCommand3.CommandText = "SELECT ID, 橋梁ID, 橋梁名, 部材, 損傷形態, 修繕１ID, 修繕２ID, 修繕３ID, 修繕４ID, 劣化過程参照ID, 判定方法, 戦略ID, 戦略名 FROM 最適修繕政策"
         Me.OleDbSelectCommand3.Connection = Me.Dc工法
         '
         'OleDbInsertCommand3
         '
-        Me.OleDbInsertCommand3.CommandText = "INSERT INTO 最適修繕政策 (ID, 橋梁ID, 橋梁名, 部材, 損傷形態, 修繕１ID, 修繕２ID, 修繕３ID, 修繕４ID, 劣化過程参照ID, 判定方法) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+        Me.OleDbInsertCommand3.CommandText = "INSERT INTO 最適修繕政策 (ID, 橋梁ID, 橋梁名, 部材, 損傷形態, 修繕１ID, 修繕２ID, 修繕３ID, 修繕４ID, 劣化過程参照ID, 判定方法, 戦略ID, 戦略名) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand3.Connection = Me.Dc工法
         Me.OleDbInsertCommand3.Parameters.Add(New System.Data.OleDb.OleDbParameter("ID", System.Data.OleDb.OleDbType.[Double], 0, "ID"))
         Me.OleDbInsertCommand3.Parameters.Add(New System.Data.OleDb.OleDbParameter("橋梁ID", System.Data.OleDb.OleDbType.[Integer], 0, "橋梁ID"))
@@ -644,6 +644,8 @@ Partial Public Class 修繕政策選定
         Me.OleDbInsertCommand3.Parameters.Add(New System.Data.OleDb.OleDbParameter("修繕４ID", System.Data.OleDb.OleDbType.[Integer], 0, "修繕４ID"))
         Me.OleDbInsertCommand3.Parameters.Add(New System.Data.OleDb.OleDbParameter("劣化過程参照ID", System.Data.OleDb.OleDbType.[Integer], 0, "劣化過程参照ID"))
         Me.OleDbInsertCommand3.Parameters.Add(New System.Data.OleDb.OleDbParameter("判定方法", System.Data.OleDb.OleDbType.VarWChar, 255, "判定方法"))
+        Me.OleDbInsertCommand3.Parameters.Add(New System.Data.OleDb.OleDbParameter("戦略ID", System.Data.OleDb.OleDbType.[Integer], 0, "戦略ID"))
+        Me.OleDbInsertCommand3.Parameters.Add(New System.Data.OleDb.OleDbParameter("戦略名", System.Data.OleDb.OleDbType.VarWChar, 255, "戦略名"))
         '
         'OleDbUpdateCommand3
         '

@@ -205,8 +205,8 @@ Partial Public Class 修繕政策選定
 		If i = 0 Then '発見なし
 			Select Case MessageBox.Show("一般です。個別に修繕政策を設定しますか？", "該当なし", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 				Case Windows.Forms.DialogResult.Yes
-					' With no individual row, the general row's repair and deterioration IDs are
-					' copied into a new row for this bridge. A general row must exist, or Item(0)
+					' With no individual row, the general row's repair and deterioration IDs and its
+					' strategy are copied into a new row for this bridge. A general row must exist, or Item(0)
 					' throws.
 					dv最適.RowFilter = " 橋梁名='一般" & "' and 部材='" & lt部材.SelectedItem & "'" & "and 損傷形態='" & cb損傷形態.SelectedItem & "'"
 
@@ -222,6 +222,8 @@ Partial Public Class 修繕政策選定
 					dr.Item("修繕２ID") = dv最適.Item(0).Item("修繕２ID")
 					dr.Item("修繕１ID") = dv最適.Item(0).Item("修繕１ID")
 					dr.Item("劣化過程参照ID") = dv最適.Item(0).Item("劣化過程参照ID")
+					dr.Item("戦略ID") = dv最適.Item(0).Item("戦略ID")
+					dr.Item("戦略名") = dv最適.Item(0).Item("戦略名")
 					dr.Item("橋梁名") = cb_br.SelectedItem
 					dr.Item("橋梁ID") = dvグループ.Item(0).Item("橋梁C")
 					dr.Item("判定方法") = dvグループ.Item(0).Item("最適化手法")

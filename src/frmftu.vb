@@ -84,6 +84,9 @@ Partial Class 最適修繕政策
         End If
 
         Dim Imax, i3F, i10 As Integer
+        ' Read again: 修繕政策選定 may have changed the rows since Load.
+        dt7最適.Clear()
+        Db最適.Fill(ds7最適, "最適修繕政策")
         i10 = dt7最適.Rows.Count
         i3F = dt7最適.Columns.Count
         Dim z(i3F - 1) As Object

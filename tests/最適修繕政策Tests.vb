@@ -89,6 +89,58 @@ Public Class 最適修繕政策Tests
     End Sub
 
     <Fact>
+    Public Sub 修繕政策選定で作った橋梁の行を一般の戦略で導出し表示しシミュレーションが使う()
+        データフォルダ()
+        開く()
+        fr最適化.rb補修工法選択.Checked = True
+        fr最適化.bt選択.PerformClick()
+        ' 修繕政策選定 from the start (an earlier test may have left it started): 青葉橋 gets its own row
+        ' for コンクリート床版 / 床版ひびわれ, with 部分打換え in place of 鋼板接着 at Ⅱ.
+        With fr選定
+            If .bt解除.Enabled Then .bt解除.PerformClick()
+            If .bt終了.Enabled Then 予約(DialogResult.No, DialogResult.Yes) : .bt終了.PerformClick()
+            .bt開始.PerformClick()
+            .rb個別.Checked = True
+            .cb_br.SelectedItem = "青葉橋"
+            予約(DialogResult.Yes)
+            .bt抽出.PerformClick()
+            .tb表示.SelectedIndex = 2
+            .cb2追加.SelectedItem = "部分打換え"
+            .bt2追加.PerformClick()
+            .cb2削除.SelectedItem = "鋼板接着"
+            .bt2削除.PerformClick()
+            .bt解除.PerformClick()
+            予約(DialogResult.Yes)
+            .bt終了.PerformClick()
+            .Hide()
+        End With
+        fr最適化.Show()
+        導出()
+        Assert.Equal("101 予防補修 部分打換え", 値("dbams-o.mdb", "SELECT 戦略ID || ' ' || 戦略名 || ' ' || 平均政策２ FROM 最適修繕政策 WHERE 橋梁名 = '青葉橋'"))
+        ' 表示 of 予防補修 reads every row of that strategy, the bridge's own too.
+        With fr最適化
+            .rb確認.Checked = True
+            .rb予防.Checked = True
+            .rb平均.Checked = True
+            .lt部材.SelectedItem = "コンクリート床版"
+            .cb損傷形態.SelectedItem = "床版ひびわれ"
+            .bt表示.PerformClick()
+            Assert.Equal("表面含浸 ひびわれ注入 部分打換え", .txd_4.Text & " " & .txd_3.Text & " " & .txd_2.Text)
+        End With
+
+        ' シミュレーション's default strategy 予防補修 finds the bridge's own row; 緑川橋 keeps the general one.
+        Dim 元の画面 As シミュレーション = frシミュレーション
+        frシミュレーション = New シミュレーション
+        予約()
+        frシミュレーション.Show()
+        GetType(シミュレーション).GetMethod("初期部材分布", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frシミュレーション, Nothing)
+        Dim ele() As weldavik.elements = CType(GetType(シミュレーション).GetField("ele", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frシミュレーション), weldavik.elements())
+        Assert.Equal({"部分打換え", "鋼板接着"}, {ele(0).補修name(0, 3), ele(1).補修name(0, 3)})
+        frシミュレーション.Hide()
+        frシミュレーション = 元の画面
+    End Sub
+
+    <Fact>
     Public Sub 状態の少ない部材は縮めた推移行列で解く()
         データフォルダ()
         ' 鋼桁・亀裂 has OK, Ⅱ and Ⅰ only: the pattern holds rows OK and Ⅱ, the row one method at Ⅱ and
