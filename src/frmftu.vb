@@ -96,8 +96,7 @@ Partial Class 最適修繕政策
         Dim a(Imax - 1), L(i10), C3 As Double
         ' Discount factor for a 4% annual rate, used for the discounted cost runs.
         C3 = 1 / 1.04
-        ' L has i10+1 entries, so these fixed member areas need at least ten rows; rows past index
-        ' 10 get an area of 0.
+        ' The element areas of the eleven general rows, in their order.
         L(0) = 12
         L(1) = 12
         L(2) = 12
@@ -118,7 +117,9 @@ Partial Class 最適修繕政策
             System.Array.Clear(z, 0, z.Length)
             System.Array.Clear(p2, 0, p2.Length)
             ReDim p(Imax, Imax)
-            部材面積 = L(i1)
+            ' Each row takes the area of the general row of its member and damage form, so that a bridge's
+            ' own row (which 修繕政策選定 appends) is priced as the row it was copied from.
+            部材面積 = L(dt7最適.Rows.IndexOf(dt7最適.Select("橋梁名 = '一般' AND 部材 = '" & dt7最適.Rows(i1)("部材") & "' AND 損傷形態 = '" & dt7最適.Rows(i1)("損傷形態") & "'")(0)))
 
             '部材の情報を得る
             Call opti.抽出(z, dt7最適, i1)

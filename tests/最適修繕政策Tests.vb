@@ -116,7 +116,8 @@ Public Class 最適修繕政策Tests
         End With
         fr最適化.Show()
         導出()
-        Assert.Equal("101 予防補修 部分打換え", 値("dbams-o.mdb", "SELECT 戦略ID || ' ' || 戦略名 || ' ' || 平均政策２ FROM 最適修繕政策 WHERE 橋梁名 = '青葉橋'"))
+        ' Priced on the general row's element of 12 m2: 部分打換え costs 12 × 30000.
+        Assert.Equal("101 予防補修 部分打換え 360000", 値("dbams-o.mdb", "SELECT 戦略ID || ' ' || 戦略名 || ' ' || 平均政策２ || ' ' || 平均修費２ FROM 最適修繕政策 WHERE 橋梁名 = '青葉橋'"))
         ' 表示 of 予防補修 reads every row of that strategy, the bridge's own too.
         With fr最適化
             .rb確認.Checked = True
