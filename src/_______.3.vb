@@ -206,8 +206,8 @@ Partial Public Class 修繕政策選定
 			Select Case MessageBox.Show("一般です。個別に修繕政策を設定しますか？", "該当なし", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 				Case Windows.Forms.DialogResult.Yes
 					' With no individual row, the general row's repair and deterioration IDs and its
-					' strategy are copied into a new row for this bridge. A general row must exist, or Item(0)
-					' throws.
+					' strategy are copied into a new row for this bridge. A general row must exist, or
+					' Item(0) throws.
 					dv最適.RowFilter = " 橋梁名='一般" & "' and 部材='" & lt部材.SelectedItem & "'" & "and 損傷形態='" & cb損傷形態.SelectedItem & "'"
 
 					' This narrows the grouping view to the bridge so that 橋梁C and 最適化手法 can be

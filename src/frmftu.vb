@@ -117,9 +117,10 @@ Partial Class 最適修繕政策
             System.Array.Clear(z, 0, z.Length)
             System.Array.Clear(p2, 0, p2.Length)
             ReDim p(Imax, Imax)
-            ' Each row takes the area of the general row of its member and damage form, so that a bridge's
-            ' own row (which 修繕政策選定 appends) is priced as the row it was copied from.
-            部材面積 = L(dt7最適.Rows.IndexOf(dt7最適.Select("橋梁名 = '一般' AND 部材 = '" & dt7最適.Rows(i1)("部材") & "' AND 損傷形態 = '" & dt7最適.Rows(i1)("損傷形態") & "'")(0)))
+            ' Each row takes the area of the general row of its member and damage form, so that a
+            ' bridge's own row (which 修繕政策選定 appends) is priced as the row it was copied from.
+            Dim 一般行() As DataRow = dt7最適.Select("橋梁名 = '一般' AND 部材 = '" & dt7最適.Rows(i1)("部材") & "' AND 損傷形態 = '" & dt7最適.Rows(i1)("損傷形態") & "'")
+            部材面積 = L(dt7最適.Rows.IndexOf(一般行(0)))
 
             '部材の情報を得る
             Call opti.抽出(z, dt7最適, i1)
