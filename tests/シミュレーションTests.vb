@@ -136,34 +136,38 @@ Public Class シミュレーションTests
     <Fact>
     Public Sub 補修戦略の選択で計算はグループと部材ごとにその戦略の政策を使う()
         データ()
-        ' An after-the-fact policy for 鋼桁・塗装劣化 at twice the preventive costs.
-        実行("dbams-o.mdb", "CREATE TEMP TABLE t AS SELECT * FROM 最適修繕政策 WHERE ID = 8;" &
-             "UPDATE t SET ID = 12, 戦略ID = 102, 戦略名 = '事後補修', 平均修費４ = 2 * 平均修費４, 平均修費１ = 2 * 平均修費１;" &
-             "INSERT INTO 最適修繕政策 SELECT * FROM t")
         Dim f As シミュレーション = 開く()
-        予約(New Action(Of Form)(Sub(w)
-                                    Dim d As 選択戦略 = CType(w, 選択戦略)
-                                    d.cb_gr.SelectedItem = "B"
-                                    d.cb戦鋼桁.SelectedItem = "事後補修"
-                                    d.Button1.PerformClick()
-                                End Sub))
-        f.bt選択戦略.PerformClick()
+        Dim 選ぶ = Sub(群 As String, 部材 As Func(Of 選択戦略, ComboBox), 戦略 As String)
+                     予約(New Action(Of Form)(Sub(w)
+                                                 Dim d As 選択戦略 = CType(w, 選択戦略)
+                                                 d.cb_gr.SelectedItem = 群
+                                                 部材(d).SelectedItem = 戦略
+                                                 d.Button1.PerformClick()
+                                             End Sub))
+                     f.bt選択戦略.PerformClick()
+                 End Sub
+        選ぶ("A", Function(d) d.cb戦コ床, "最適補修")
+        選ぶ("B", Function(d) d.cb戦鋼桁, "事後補修")
         Assert.Equal("事後補修", シミュレーション.選択戦略(0, 3))
         Assert.Equal("予防補修", シミュレーション.選択戦略(1, 3))
         Assert.Equal("予防補修", シミュレーション.選択戦略(0, 0))
+        Assert.Equal("最適補修", シミュレーション.選択戦略(1, 0))
 
         f.tb_term.Text = "2"
         予約(予算(20000, 0, 10, 1, 0, 10000))
         f.bt_gr制約.PerformClick()
         計算(f, 1)
         Dim o As weldavik.elements(,) = 値の(Of weldavik.elements(,))(f, "o_ele")
-        ' 桜大橋 (group B, 記録ID 1, 4 steel girders over 420 m2) and 緑川橋 (group A, 記録ID 2, no steel).
+        ' 桜大橋 (group B, 記録ID 1, 4 steel girders over 420 m2): the shipped 事後補修 row of
+        ' 塗装劣化 leaves states Ⅳ and Ⅲ alone.
         Assert.Equal("桜大橋", o(1, 1).橋梁名)
         Assert.Equal("事後補修", o(1, 1).戦略(3))
+        Assert.Equal({"放置", "放置"}, {o(1, 1).補修name(3, 1), o(1, 1).補修name(3, 2)})
         Assert.Equal(政策("平均修費１", "塗装劣化", "事後補修") * 420 / 4, o(1, 1).cost(3, 4), 6)
-        Assert.Equal(2 * 政策("平均修費１", "塗装劣化"), 政策("平均修費１", "塗装劣化", "事後補修"))
+        ' 緑川橋 (group A, 記録ID 2, no steel).
         Assert.Equal("緑川橋", o(1, 2).橋梁名)
-        Assert.Equal("予防補修", o(1, 2).戦略(3))
+        Assert.Equal({"最適補修", "予防補修"}, {o(1, 2).戦略(0), o(1, 2).戦略(3)})
+        Assert.Equal(値("dbams-o.mdb", "SELECT 平均政策４ FROM 最適修繕政策 WHERE 戦略名 = '最適補修' AND 部材 = 'コンクリート床版' AND 損傷形態 = '" & シミュレーション.選択損傷(0) & "'"), o(1, 2).補修name(0, 1))
         Assert.Equal(政策("平均修費４", "塗装劣化"), o(1, 2).cost(3, 1), 6)
     End Sub
 

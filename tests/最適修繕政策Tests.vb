@@ -61,7 +61,7 @@ Public Class 最適修繕政策Tests
     <Fact>
     Public Sub 表示は選んだ部材と戦略の政策と費用を示す()
         データフォルダ()
-        実行("dbams-o.mdb", "UPDATE 最適修繕政策 SET 部材 = 'コンクリート桁', 損傷形態 = 'ひびわれ', 戦略ID = 102, 平均費用 = 5678, 平均政策４ = '甲', 相対費用４ = 1234, 平均政策１ = '乙' WHERE ID = 4")
+        実行("dbams-o.mdb", "UPDATE 最適修繕政策 SET 平均費用 = 5678, 平均政策４ = '甲', 相対費用４ = 1234, 平均政策１ = '乙' WHERE 戦略ID = 102 AND 部材 = 'コンクリート桁' AND 損傷形態 = 'ひびわれ'")
         開く()
         With fr最適化
             .rb確認.Checked = True
