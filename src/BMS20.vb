@@ -425,10 +425,11 @@ Partial Public Class 点検
 
     Private Sub btマニュアル_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btマニュアル.Click
 
-        Dim frmsub3 As New 点検手動入力
+        Dim frmsub3 As 点検手動入力
         frmsub3 = New 点検手動入力
         ' ShowDialog blocks this form until the manual-entry form is closed.
         frmsub3.ShowDialog()
+        frmsub3.Dispose()
 
     End Sub
 
