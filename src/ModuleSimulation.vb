@@ -1113,6 +1113,7 @@ Module ModuleSimulation
                         部材数(2) = dv.Item(0)("コ桁剥離3")
                         部材数(3) = dv.Item(0)("コ桁剥離2")
                         部材数(4) = dv.Item(0)("コ桁剥離1")
+                        ll = 部材数(1) + 部材数(2) + 部材数(3) + 部材数(4)
                         If 部材数(0) >= ll Then
                             部材数(0) = dv.Item(0)("コ桁総数") - ll
                         Else
@@ -1127,6 +1128,7 @@ Module ModuleSimulation
                         部材数(2) = dv.Item(0)("コ下ひび3")
                         部材数(3) = dv.Item(0)("コ下ひび2")
                         部材数(4) = dv.Item(0)("コ下ひび1")
+                        ll = 部材数(1) + 部材数(2) + 部材数(3) + 部材数(4)
                         If 部材数(0) >= ll Then
                             部材数(0) = dv.Item(0)("コ下総数") - ll
                         Else
@@ -1138,6 +1140,7 @@ Module ModuleSimulation
                         部材数(2) = dv.Item(0)("コ下剥離3")
                         部材数(3) = dv.Item(0)("コ下剥離2")
                         部材数(4) = dv.Item(0)("コ下剥離1")
+                        ll = 部材数(1) + 部材数(2) + 部材数(3) + 部材数(4)
                         If 部材数(0) >= ll Then
                             部材数(0) = dv.Item(0)("コ下総数") - ll
                         Else
@@ -1153,6 +1156,7 @@ Module ModuleSimulation
                         部材数(2) = dv.Item(0)("鋼桁塗装3")
                         部材数(3) = dv.Item(0)("鋼桁塗装2")
                         部材数(4) = dv.Item(0)("鋼桁塗装1")
+                        ll = 部材数(1) + 部材数(2) + 部材数(3) + 部材数(4)
                         If 部材数(0) >= ll Then
                             部材数(0) = dv.Item(0)("鋼桁総数") - ll
                         Else
@@ -1164,6 +1168,7 @@ Module ModuleSimulation
                         部材数(2) = dv.Item(0)("鋼桁腐食3")
                         部材数(3) = dv.Item(0)("鋼桁腐食2")
                         部材数(4) = dv.Item(0)("鋼桁腐食1")
+                        ll = 部材数(1) + 部材数(2) + 部材数(3) + 部材数(4)
                         If 部材数(0) >= ll Then
                             部材数(0) = dv.Item(0)("鋼桁総数") - ll
                         Else
@@ -1175,6 +1180,7 @@ Module ModuleSimulation
                         部材数(2) = dv.Item(0)("鋼桁亀裂3")
                         部材数(3) = dv.Item(0)("鋼桁亀裂2")
                         部材数(4) = dv.Item(0)("鋼桁亀裂1")
+                        ll = 部材数(1) + 部材数(2) + 部材数(3) + 部材数(4)
                         If 部材数(0) >= ll Then
                             部材数(0) = dv.Item(0)("鋼桁総数") - ll
                         Else
@@ -1189,6 +1195,7 @@ Module ModuleSimulation
                         部材数(2) = dv.Item(0)("支承3")
                         部材数(3) = dv.Item(0)("支承2")
                         部材数(4) = dv.Item(0)("支承1")
+                        ll = 部材数(1) + 部材数(2) + 部材数(3) + 部材数(4)
                         If 部材数(0) >= ll Then
                             部材数(0) = dv.Item(0)("支承総数") - ll
                         Else
