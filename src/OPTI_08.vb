@@ -194,13 +194,14 @@ Partial Module opti
                 e = 0
                 er1 = 0
                 er2 = 0
+                b = False
                 ' This default stands when a row has no valid move.
                 tnew = k(i + 1)
                 For j = 0 To strn - 1
                     e = xkP(i + 1, 2 * j + 1)
                     If e >= 0 Then
                         er1 = xkP(i + 1, 2 * j) + uu(e)
-                        If j = 0 Then er2 = er1 : tnew = 0
+                        If Not b Then er2 = er1 : tnew = j : b = True
                         If j <> 0 Then
                             ' Ties go to the later move.
                             If er1 <= er2 Then
