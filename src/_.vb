@@ -30,9 +30,9 @@ Public Class 親
     End Sub
 
     Private Sub meメニュー_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles meメニュー.Click
-        ' Every menu handler assumes some MDI child is active. Hide keeps the form instance, so
+        ' A menu handler hides the active MDI child, if any. Hide keeps the form instance, so
         ' its state remains when it is shown again.
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         frメニュー.Show()
     End Sub
 
@@ -47,52 +47,52 @@ Public Class 親
     End Sub
 
     Private Sub me諸元_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles me諸元.Click
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         fr諸元.Show()
     End Sub
 
     Private Sub me点検_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles me点検.Click
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         fr点検.Show()
     End Sub
 
     Private Sub me工法_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles me工法.Click
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         fr修繕工法.Show()
     End Sub
 
     Private Sub me確率_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles me確率.Click
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         fr推計.Show()
     End Sub
 
     Private Sub me補修戦略_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles me補修戦略.Click
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         fr最適化.Show()
     End Sub
 
     Private Sub meグループ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles meグループ.Click
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         frグルーピング.Show()
     End Sub
 
     Private Sub meシミュ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles meシミュ.Click
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         frシミュレーション.Show()
     End Sub
 
     Private Sub me戦術_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles me戦術.Click
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         fr優先順位.Show()
     End Sub
 
     Private Sub me補修記載_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles me補修記載.Click
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         fr修繕記載.Show()
     End Sub
 
     Private Sub me管理会計_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles me管理会計.Click
-        ActiveMdiChild.Hide()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Hide()
         fr管理会計.Show()
     End Sub
 
