@@ -15,6 +15,7 @@ Public Class 補正値
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim bl As Boolean
+        Try
         With fr点検
             '====== Form133で入力されたもの========
             '
@@ -87,6 +88,10 @@ Public Class 補正値
             .補正劣化(4, 0, 3) = t_5_1_3.Text
             .補正劣化(4, 0, 4) = t_5_1_4.Text
         End With
+        Catch ex As InvalidCastException
+            Call MessageBox.Show("数値を入力してください", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         ' The check reads fr点検.補正劣化, so it has to run after the copy above. On failure the
         ' rejected values are already stored there and the form stays open.
         Call エラー(bl)
