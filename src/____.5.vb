@@ -63,8 +63,6 @@ Public Class 推計結果
             Next j
         Next i
 
-        Me.Close()
-
     End Sub
 
     Private Sub btclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btclose.Click
