@@ -161,10 +161,12 @@ Public Class 橋梁の抽出
             End With
         Next j
         For j = 0 To ncomb
-            ' At least one non-zero year must remain, or setting SelectedIndex to 0 on an empty
-            ' combo throws.
-            comb(2 * j).SelectedIndex = 0
-            comb(2 * j + 1).SelectedIndex = 0
+            ' An empty combo is left without a selection, because setting SelectedIndex to 0 on it
+            ' throws.
+            If comb(2 * j).Items.Count > 0 Then
+                comb(2 * j).SelectedIndex = 0
+                comb(2 * j + 1).SelectedIndex = 0
+            End If
         Next
 
         ' The lists, combos and checkboxes must already be in the arrays, because each newly
