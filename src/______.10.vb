@@ -144,7 +144,7 @@ Partial Public Class 最適修繕政策
                                 txc_2.Visible = False
                                 txd_1.Visible = False
                             Case 2
-                                txd_4.Text = dr.Item("割引政策２")
+                                txd_4.Text = dr.Item("割引政策１")
                                 txc_4.Visible = False
                                 txd_3.Visible = False
                                 txc_3.Visible = False
@@ -159,6 +159,8 @@ Partial Public Class 最適修繕政策
                 ' are shown here and hidden on the discounted path.
                 lb1.Visible = True
                 txave.Visible = True
+                lb1.Text = "平均費用"
+                lb2.Text = "相対費用"
                 For i = 0 To h函数 - 1
                     If lt部材.SelectedItem = dt7最適.Rows(i).Item("部材") And cb損傷形態.SelectedItem = dt7最適.Rows(i).Item("損傷形態") And dt7最適.Rows(i).Item("戦略ID") = h戦略 Then
 
@@ -208,7 +210,7 @@ Partial Public Class 最適修繕政策
                                 txc_2.Visible = False
                                 txd_1.Visible = False
                             Case 2
-                                txd_4.Text = dr.Item("平均政策２")
+                                txd_4.Text = dr.Item("平均政策１")
                                 txc_4.Visible = False
                                 txd_3.Visible = False
                                 txc_3.Visible = False
@@ -265,7 +267,7 @@ Partial Public Class 最適修繕政策
                                 txc_2.Visible = False
                                 txd_1.Visible = False
                             Case 2
-                                txd_4.Text = dr.Item("割引政策２")
+                                txd_4.Text = dr.Item("割引政策１")
                                 txc_4.Visible = False
                                 txd_3.Visible = False
                                 txc_3.Visible = False
@@ -321,7 +323,7 @@ Partial Public Class 最適修繕政策
                                 txc_2.Visible = False
                                 txd_1.Visible = False
                             Case 2
-                                txd_4.Text = dr.Item("平均政策２")
+                                txd_4.Text = dr.Item("平均政策１")
                                 txc_4.Visible = False
                                 txd_3.Visible = False
                                 txc_3.Visible = False
@@ -380,7 +382,7 @@ Partial Public Class 最適修繕政策
                                 txc_2.Visible = False
                                 txd_1.Visible = False
                             Case 2
-                                txd_4.Text = dr.Item("割引政策２")
+                                txd_4.Text = dr.Item("割引政策１")
                                 txc_4.Visible = False
                                 txd_3.Visible = False
                                 txc_3.Visible = False
@@ -436,7 +438,7 @@ Partial Public Class 最適修繕政策
                                 txc_2.Visible = False
                                 txd_1.Visible = False
                             Case 2
-                                txd_4.Text = dr.Item("平均政策２")
+                                txd_4.Text = dr.Item("平均政策１")
                                 txc_4.Visible = False
                                 txd_3.Visible = False
                                 txc_3.Visible = False
@@ -474,9 +476,9 @@ Partial Public Class 最適修繕政策
 
                 lb1.Visible = False
                 txave.Visible = False
-                ' lb1 is cleared and hidden while lb2 is retitled for life-cycle cost. The
-                ' strategy branches above never set these two texts, so they keep what the last
-                ' bridge display wrote.
+                ' lb1 is cleared and hidden while lb2 is retitled for life-cycle cost. Only the
+                ' general average branch above sets these two texts; the other strategy branches
+                ' keep what the last display wrote.
                 lb1.Text = ""
                 lb2.Text = "ライフサイクルコスト"
 
@@ -523,7 +525,7 @@ Partial Public Class 最適修繕政策
                                 txc_2.Visible = False
                                 txd_1.Visible = False
                             Case 2
-                                txd_4.Text = dr.Item("割引政策２")
+                                txd_4.Text = dr.Item("割引政策１")
                                 txc_4.Visible = False
                                 txd_3.Visible = False
                                 txc_3.Visible = False
@@ -588,7 +590,7 @@ Partial Public Class 最適修繕政策
                                 txc_2.Visible = False
                                 txd_1.Visible = False
                             Case 2
-                                txd_4.Text = dr.Item("平均政策２")
+                                txd_4.Text = dr.Item("平均政策１")
                                 txc_4.Visible = False
                                 txd_3.Visible = False
                                 txc_3.Visible = False
