@@ -79,6 +79,13 @@ Partial Public Class 修繕政策選定
         ' touched.
         If cb1削除.Items.Count = 1 Then MessageBox.Show("これ以上は削除できません", "エラー") : Exit Sub
         c1 = dt工法.Rows.Count
+        Select Case True
+            Case rb一般.Checked
+                橋梁名 = "一般"
+            Case rb個別.Checked
+                bt一般化.Enabled = True
+                橋梁名 = 橋梁名
+        End Select
         Call 削除(dcode, strn, nc, dt工法, dv1, lt部材.SelectedItem, cb損傷形態.SelectedItem, "Ⅰ", cb1削除, cb1追加, cb1削除, cb2削除, cb3削除, cb4削除, cb1追加, cb2追加, cb3追加, cb4追加, c1, 橋梁名, dv最適, dt最適, bt4削除, bt3削除, bt2削除, bt1削除, bt4追加, bt3追加, bt2追加, bt1追加, dv4, dv3, dv2, dv1)
     End Sub
 
