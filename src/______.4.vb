@@ -268,10 +268,10 @@ Public Class 点検手動入力
 
         ' Skip the Nothing cells. Calling .Text on them through late binding would throw.
         For Each tb As Object In obj
-            If tb IsNot Nothing AndAlso Not IsNumeric(tb.Text) Then blo = False
+            If tb IsNot Nothing AndAlso (Not IsNumeric(tb.Text) OrElse 整数範囲外(tb.Text)) Then blo = False
         Next
         For Each tb As Object In obj2
-            If Not IsNumeric(tb.Text) Then blo = False
+            If Not IsNumeric(tb.Text) OrElse (tb IsNot tx7_6 AndAlso 整数範囲外(tb.Text)) Then blo = False
         Next
         ' Stop before the CInt conversions below, which throw on text that is not numeric.
         If Not blo Then Exit Sub
@@ -383,6 +383,11 @@ Public Class 点検手動入力
 
     End Sub
 #End Region
+
+    Private Function 整数範囲外(ByVal s As String) As Boolean
+        Dim d As Double = Math.Round(CDbl(s))
+        Return d > Integer.MaxValue OrElse d < Integer.MinValue
+    End Function
 
 #Region "総数エラー"
     Private Sub 総数エラー(ByRef blo2 As Boolean)
