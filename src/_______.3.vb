@@ -194,7 +194,7 @@ Partial Public Class 修繕政策選定
 		c3 = dv最適.Count
 		IDN = -1
 		For c4 = 0 To c3 - 1
-			c5 = dt最適.Rows(c4).Item("ID")
+			c5 = dv最適.Item(c4).Item("ID")
 			If IDN < c5 Then IDN = c5
 		Next
 		' Looks up the policy row for this bridge, member and damage type. Only Item(0) is read,
@@ -333,7 +333,7 @@ Partial Public Class 修繕政策選定
 							' m ends as the last matching row index. If nothing matches, m keeps
 							' whatever value it held before.
 							For l = 0 To k - 1
-								If dt最適.Rows(l).Item("橋梁名") = cb_br.SelectedItem And dt最適.Rows(l).Item("部材") = lt部材.SelectedItem And dt最適.Rows(l).Item("損傷形態") = cb損傷形態.SelectedItem Then m = l
+								If dt最適.Rows(l).RowState <> DataRowState.Deleted AndAlso (dt最適.Rows(l).Item("橋梁名") = cb_br.SelectedItem And dt最適.Rows(l).Item("部材") = lt部材.SelectedItem And dt最適.Rows(l).Item("損傷形態") = cb損傷形態.SelectedItem) Then m = l
 							Next
 
 							r5 = dt最適.Rows(m)
@@ -351,7 +351,7 @@ Partial Public Class 修繕政策選定
 				Case Windows.Forms.DialogResult.Yes
 					k = dt最適.Rows.Count
 					For l = 0 To k - 1
-						If dt最適.Rows(l).Item("橋梁名") = cb_br.SelectedItem And dt最適.Rows(l).Item("部材") = lt部材.SelectedItem And dt最適.Rows(l).Item("損傷形態") = cb損傷形態.SelectedItem Then m = l
+						If dt最適.Rows(l).RowState <> DataRowState.Deleted AndAlso (dt最適.Rows(l).Item("橋梁名") = cb_br.SelectedItem And dt最適.Rows(l).Item("部材") = lt部材.SelectedItem And dt最適.Rows(l).Item("損傷形態") = cb損傷形態.SelectedItem) Then m = l
 					Next
 					r5 = dt最適.Rows(m)
 					r5.Delete()
@@ -361,7 +361,7 @@ Partial Public Class 修繕政策選定
 					k = dt最適.Rows.Count
 
 					For l = 0 To k - 1
-						If dt最適.Rows(l).Item("橋梁名") = cb_br.SelectedItem And dt最適.Rows(l).Item("部材") = lt部材.SelectedItem And dt最適.Rows(l).Item("損傷形態") = cb損傷形態.SelectedItem Then m = l
+						If dt最適.Rows(l).RowState <> DataRowState.Deleted AndAlso (dt最適.Rows(l).Item("橋梁名") = cb_br.SelectedItem And dt最適.Rows(l).Item("部材") = lt部材.SelectedItem And dt最適.Rows(l).Item("損傷形態") = cb損傷形態.SelectedItem) Then m = l
 					Next
 					dt最適.Rows(m).Item("修繕４ID") = c4
 					dt最適.Rows(m).Item("修繕３ID") = c3
