@@ -103,7 +103,7 @@ Public Class シミュ残高試算表
         ' Only the regular reserve gets the ▼ marker when negative. The "C" format follows the
         ' current culture's currency.
         If 普通引当金(iterm) < 0 Then
-            tx普通引当.Text = ("▼" & 普通引当金(iterm).ToString("C"))
+            tx普通引当.Text = ("▼" & Math.Abs(普通引当金(iterm)).ToString("C"))
         Else
             tx普通引当.Text = 普通引当金(iterm).ToString("C")
         End If
