@@ -21,6 +21,7 @@ Public Class シミュレーション優先順位
         年数 = 1
         年数down.Enabled = False
         試行年数 = frシミュレーション.pre_term
+        年数up.Enabled = (試行年数 > 1)
 
         ' 年度 is compared as text, so the year is quoted. The view starts on year 1, matching the
         ' label's initial "１年目".
@@ -65,12 +66,14 @@ Public Class シミュレーション優先順位
             Dim dr As DialogResult = .ShowDialog()
             If (dr = DialogResult.Cancel) Then Exit Sub
 
-            If Path.GetExtension(.FileName) = ".csv" Then
+            If Path.GetExtension(.FileName).ToLowerInvariant() = ".csv" Then
                 ' Table is the whole underlying table, so every year is written, not only the one
                 ' shown.
                 csv_from_table(.FileName, dv優先順位.Table)
-            ElseIf Path.GetExtension(.FileName) = ".xls" Then
+            ElseIf Path.GetExtension(.FileName).ToLowerInvariant() = ".xls" Then
                 xls_from_table(.FileName, dv優先順位.Table)
+            Else
+                Exit Sub
             End If
             MessageBox.Show("保存しました。")
 
