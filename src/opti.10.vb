@@ -324,6 +324,7 @@ Module opti
 
                 Next j
             ElseIf Not cbn削除.Items.Contains(s) Then
+                id = dvn(i).Item("ID")
 
                 For j = 0 To c1 - 1
 
@@ -545,10 +546,8 @@ Module opti
                     ' Divides by 10^(4k) to bring the leading group before the decimal point. For
                     ' example, 120345 becomes 12.0345, giving 12, and the remainder scales back to
                     ' 345.
-                    k2 = k2 / (10 ^ (4 * k))
-                    sl(j, i) = k2
-                    k2 = k2 - CInt(k2)
-                    k2 = k2 * (10 ^ (4 * k))
+                    sl(j, i) = Int(k2 / (10 ^ (4 * k)))
+                    k2 = k2 - sl(j, i) * (10 ^ (4 * k))
                     k = k - 1
                 Next i
                 If m2(j) <> strn - 2 Then
