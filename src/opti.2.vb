@@ -54,12 +54,10 @@ Partial Module opti
             Else
                 cc = jj(k)
                 ' Groups are read highest first: 30012/10^4 = 3.0012 gives ID 3, then the
-                ' remainder 0.0012*10^4 gives ID 12.
+                ' remainder 30012-3*10^4 gives ID 12.
                 For l = 0 To jj(k)
-                    c = c / 10 ^ (4 * cc)
-                    bango(k, l) = CInt(c)
-                    c = c - CInt(c)
-                    c = c * 10 ^ (4 * cc)
+                    bango(k, l) = Int(c / 10 ^ (4 * cc))
+                    c = c - bango(k, l) * 10 ^ (4 * cc)
                     cc = cc - 1
                 Next
 
