@@ -215,7 +215,7 @@ Partial Module opti
             Else
                 j = 0
                 For mb = l To nc
-                    j = j + (p(l, mb) * (uu(mb) + i(mb, 0)) / 1 + dr)
+                    j = j + (p(l, mb) * (uu(mb) + i(mb, 0)) * dr)
                 Next
                 b_dis(l) = j - uu(i(l, 1))
             End If
