@@ -129,6 +129,7 @@ Partial Module opti
                 uu(i) = il(i, nc)
             Next i
             v = il(0, nc)
+            uu(nc) = uu(kr2(nc, 1)) + kr2(nc, 0)
             For i = 0 To nc
                 j(i) = das(i)
             Next i
