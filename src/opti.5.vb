@@ -223,7 +223,7 @@ Partial Module opti
             For o = 0 To nc - 2
                 t0 = 0
                 c = 0
-                d = 0
+                d = Double.MaxValue
                 ' e stays lb only if no option is picked below.
                 e = lb(o + 1)
                 For j = 0 To strn - 1
@@ -271,7 +271,7 @@ Partial Module opti
             Else
                 cm = 0
                 For j = o To nc
-                    cm = cm + (p(o, j) * (uu(j) + i(j, 0)) / 1 + dr)
+                    cm = cm + (p(o, j) * (uu(j) + i(j, 0)) * dr)
                 Next j
 
                 b_dis(o) = cm - uu(i(o, 1)) ''''' uu(5) if or if no disrop then number of elements decrease, also for temp matrix change
