@@ -213,7 +213,7 @@ Partial Module opti
 			For n = 0 To nc - 2
 				m = 0
 				hyo = 0
-				dmin = 0
+				dmin = Double.MaxValue
 				k = t(n + 1)
 				
 				For i = 0 To strn - 1
