@@ -134,6 +134,7 @@ Module opti
         Next
         ' Only states 0..nc-1 enter the system; with m = 1, nc may be at most 21.
         Call Ren(sm2, nc - 1, 1, dummy, i)
+        If i <> 0 Then Exit Sub
 
         For j = 0 To nc - 1
             LCCA(j) = sm2(j, nc)
@@ -280,6 +281,7 @@ Module opti
             sm2(j, 0) = 1.0#
         Next
         Call Ren(sm2, nc - 1, 1, dc, i)
+        If i <> 0 Then Exit Sub
 
         For j = 1 To nc - 1
             uu(j) = sm2(j, nc)
