@@ -212,7 +212,7 @@ Partial Module opti
             Else
                 v1 = 0
                 For i = j To nc
-                    v1 = v1 + (((p(j, i) * (uu(i) + n_line(i, 0))) / 1) + dr)
+                    v1 = v1 + (((p(j, i) * (uu(i) + n_line(i, 0))) / 1) * dr)
                 Next
                 b_dis(j) = v1 - uu(n_line(j, 1))
             End If
