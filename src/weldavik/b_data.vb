@@ -15,7 +15,7 @@ Public Class b_data
     ''' Three slots: 0 is the DB number, 1 the replacement cost, 2 the span count.
     ''' </summary>
     Dim x(2) As Integer
-    Dim y(0) As Integer
+    Dim y(0) As Double
 
     Public Property DB管理番号() As Integer
         Get
@@ -114,7 +114,6 @@ Public Class b_data
         End Set
     End Property
     Public Property 橋面積() As Double
-#Disable Warning BC42016 ' 暗黙的な変換 'Double' から 'Integer' 。
         Get
             Return y(0)
         End Get
@@ -122,7 +121,6 @@ Public Class b_data
             y(0) = Value
         End Set
     End Property
-#Enable Warning BC42016 ' 暗黙的な変換 'Double' から 'Integer' 。
 #End Region
 
 #Region "データテーブル:構造諸元テーブル"
