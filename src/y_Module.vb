@@ -132,9 +132,12 @@ Module y_DataModule
         '   テーブルを作成する。
         '   既にテーブルがあった場合は上書きするかどうか問い合わせる。
         makes = False
-        ' The table is created first. Only if that fails is the user asked whether to drop and
-        ' recreate it.
+        ' The table is created first. Only if that fails and the table exists is the user asked
+        ' whether to drop and recreate it.
         newtable(ocn, tbname, member, types, nmax, be_table)
+        If be_table AndAlso Not table_exists(ocn, tbname) Then
+            Exit Sub
+        End If
         If be_table Then
 
             ' Style 1 shows OK and Cancel. Only OK leads to the drop and recreate.
@@ -148,9 +151,13 @@ Module y_DataModule
                     Exit Sub
                 Case True
                     ' The drop and second create each open and close the connection themselves.
-                    ' The be_table from the second create is not checked.
+                    ' A failed second create cancels.
                     delete_table(ocn, tbname)
                     newtable(ocn, tbname, member, types, nmax, be_table)
+                    If be_table Then
+                        makes = False
+                        Exit Sub
+                    End If
             End Select
         Else
             makes = True
@@ -219,6 +226,20 @@ Module y_DataModule
         End Try
 
     End Sub
+
+    Private Function table_exists(ByVal ocn As OleDbConnection, ByVal tablename As String) As Boolean
+        Dim schema As DataTable
+        Try
+            ocn.Open()
+            schema = ocn.GetOleDbSchemaTable( _
+            OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, tablename, "TABLE"})
+            ocn.Close()
+            Return schema.Rows.Count > 0
+        Catch ex As Exception
+            ocn.Close()
+            Return False
+        End Try
+    End Function
 
     '   行をフィルドする場合の命令　（Fill(ds,Tablename)）
     '   選択命令の作成

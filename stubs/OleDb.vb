@@ -72,10 +72,15 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        ' Tables restricted to "TABLE": the user tables, TABLE_NAME in column 2.
+        ' Tables restricted to "TABLE": the user tables, TABLE_NAME in column 2; a TABLE_NAME restriction
+        ' (restrictions(2)) keeps the table of that name, compared without case as Jet does.
         Public Function GetOleDbSchemaTable(ByVal schema As Guid, ByVal restrictions As Object()) As DataTable
-            Return New OleDbCommand("SELECT NULL AS TABLE_CATALOG, NULL AS TABLE_SCHEMA, name AS TABLE_NAME, 'TABLE' AS TABLE_TYPE " &
-                                    "FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite!_%' ESCAPE '!' ORDER BY name", Me).読込()
+            Dim cmd As New OleDbCommand("SELECT NULL AS TABLE_CATALOG, NULL AS TABLE_SCHEMA, name AS TABLE_NAME, 'TABLE' AS TABLE_TYPE " &
+                                        "FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite!_%' ESCAPE '!' " &
+                                        "AND (? IS NULL OR name = ? COLLATE NOCASE) ORDER BY name", Me)
+            cmd.Parameters.AddWithValue("名前", restrictions(2))
+            cmd.Parameters.AddWithValue("名前", restrictions(2))
+            Return cmd.読込()
         End Function
 
         Public Overrides ReadOnly Property Database As String
