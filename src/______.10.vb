@@ -280,6 +280,8 @@ Partial Public Class 最適修繕政策
             Else    '予防　平均費用法の表示処理
                 lb1.Visible = True
                 txave.Visible = True
+                lb1.Text = "平均費用"
+                lb2.Text = "相対費用"
                 For i = 0 To h函数 - 1
                     If lt部材.SelectedItem = dt7最適.Rows(i).Item("部材") And cb損傷形態.SelectedItem = dt7最適.Rows(i).Item("損傷形態") And dt7最適.Rows(i).Item("戦略ID") = h戦略 Then
 
@@ -395,6 +397,8 @@ Partial Public Class 最適修繕政策
             Else    '事後　平均費用法の表示処理
                 lb1.Visible = True
                 txave.Visible = True
+                lb1.Text = "平均費用"
+                lb2.Text = "相対費用"
                 For i = 0 To h函数 - 1
                     If lt部材.SelectedItem = dt7最適.Rows(i).Item("部材") And cb損傷形態.SelectedItem = dt7最適.Rows(i).Item("損傷形態") And dt7最適.Rows(i).Item("戦略ID") = h戦略 Then
 
@@ -476,9 +480,9 @@ Partial Public Class 最適修繕政策
 
                 lb1.Visible = False
                 txave.Visible = False
-                ' lb1 is cleared and hidden while lb2 is retitled for life-cycle cost. Only the
-                ' general average branch above sets these two texts; the other strategy branches
-                ' keep what the last display wrote.
+                ' lb1 is cleared and hidden while lb2 is retitled for life-cycle cost. The average
+                ' branches above set these two texts back; the discounted ones keep what the last
+                ' display wrote.
                 lb1.Text = ""
                 lb2.Text = "ライフサイクルコスト"
 
