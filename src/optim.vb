@@ -178,7 +178,7 @@ Partial Module opti
         For j = 0 To nc - 2
             Dim ccl As Integer = 0
             Dim dc As Double = 0
-            Dim ads As Double = 0
+            Dim ads As Double = Double.MaxValue
             Dim cds As Integer = act_cl(j + 1)
             For i = 0 To strn - 1
                 ccl = eqn(j + 1, (2 * i) + 1)
