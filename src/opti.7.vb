@@ -153,7 +153,7 @@ Module opti
             Else
                 kin = 0.0
                 For k = j To nc
-                    kin = kin + p(j, k) * (LCCA(k) + a(k, 0)) / 1.0 + dr
+                    kin = kin + p(j, k) * (LCCA(k) + a(k, 0)) * dr
                 Next
                 b_ave(j) = kin - LCCA(a(j, 1))
             End If
