@@ -176,6 +176,7 @@ Partial Module opti
             Next i
             ' ----- begin Pseudo invers sol.
             Ren(Aug, nc - 1, 1, dArg, m)
+            If m <> 0 Then Exit Sub
             For i = 1 To nc - 1
                 ' The solution is read back from column nc.
                 uu(i) = Aug(i, nc)

@@ -161,6 +161,7 @@ Partial Module opti
         Next
         ' Only rows and columns 0 to nc-1 are solved, so uu(nc) is filled in after convergence.
         Ren(aau, nc - 1, 1, j, m)
+        If m <> 0 Then Exit Sub
 
         For l = 0 To nc - 1
             uu(l) = aau(l, nc)

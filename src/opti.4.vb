@@ -125,6 +125,7 @@ Partial Module opti
                 il(i, 0) = 1
             Next i
             Ren(il, nc - 1, 1, kt, k1)
+            If k1 <> 0 Then Exit Sub
             For i = 1 To nc - 1
                 uu(i) = il(i, nc)
             Next i

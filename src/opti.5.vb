@@ -211,6 +211,7 @@ Partial Module opti
             Next i1
 
             Ren(a_b, nc - 1, 1, h, n)
+            If n <> 0 Then Exit Sub
 
             For i1 = 0 To nc - 1
                 uu(i1) = a_b(i1, nc)

@@ -200,6 +200,7 @@ Partial Module opti
 			Next n
 			
 			Call Ren(b, nc - 1, 1, sita, mi)
+			If mi <> 0 Then Exit Sub
 			
 			For n = 1 To nc - 1
 				uu(n) = b(n, nc)

@@ -169,6 +169,7 @@ Partial Module opti
             a51(j, nc) = a22(j, nc + 1)
         Next
         Ren(a51, nc - 1, 1, v2, ncl)
+        If ncl <> 0 Then Exit Sub
         For j = 0 To nc - 1
             uu(j) = a51(j, nc)
         Next
