@@ -39,11 +39,13 @@ Public Class 最適修繕政策Tests
     Public Sub 補修戦略導出は戦略ごとの政策と費用を書き込む()
         データフォルダ()
         ' The first two rows (床版, 12 m2 each) get one pattern and one m2 method per level back to OK,
-        ' row 1 with 予防補修 (101) and row 2 with 事後補修 (102).
+        ' row 1 with 予防補修 (101) and row 2 with 事後補修 (102); row 3 is row 1 with a cheaper method
+        ' listed first at Ⅳ.
         実行("dbams-o.mdb", "DELETE FROM 劣化過程 WHERE パターン整理番号 = 1;" &
             "INSERT INTO 劣化過程 (ID, パターン整理番号, 損傷度, OK, [4], [3], [2], [1]) VALUES (901, 1, 'OK', 0.5, 0.5, 0, 0, 0), (902, 1, 'Ⅳ', 0, 0.5, 0.5, 0, 0), (903, 1, 'Ⅲ', 0, 0, 0.5, 0.5, 0), (904, 1, 'Ⅱ', 0, 0, 0, 0.5, 0.5);" &
-            "INSERT INTO 修繕工法 (ID, 修繕工法名, 修繕単価, 単位, 回復ランク) VALUES (1941, '工法Ⅳ', 1000, 'm2', 'OK'), (1931, '工法Ⅲ', 2000, 'm2', 'OK'), (1921, '工法Ⅱ', 4000, 'm2', 'OK'), (1911, '工法Ⅰ', 10000, 'm2', 'OK');" &
-            "UPDATE 最適修繕政策 SET 劣化過程参照ID = 1, 修繕４ID = 1941, 修繕３ID = 1931, 修繕２ID = 1921, 修繕１ID = 1911, 戦略ID = 100 + ID WHERE ID IN (1, 2)")
+            "INSERT INTO 修繕工法 (ID, 修繕工法名, 修繕単価, 単位, 回復ランク) VALUES (1941, '工法Ⅳ', 1000, 'm2', 'OK'), (1931, '工法Ⅲ', 2000, 'm2', 'OK'), (1921, '工法Ⅱ', 4000, 'm2', 'OK'), (1911, '工法Ⅰ', 10000, 'm2', 'OK'), (1942, '工法Ⅳ安', 500, 'm2', 'OK');" &
+            "UPDATE 最適修繕政策 SET 劣化過程参照ID = 1, 修繕４ID = 1941, 修繕３ID = 1931, 修繕２ID = 1921, 修繕１ID = 1911, 戦略ID = 100 + ID WHERE ID IN (1, 2);" &
+            "UPDATE 最適修繕政策 SET 劣化過程参照ID = 1, 修繕４ID = 19421941, 修繕３ID = 1931, 修繕２ID = 1921, 修繕１ID = 1911, 戦略ID = 101 WHERE ID = 3")
         開く()
         導出()
         ' Per element the methods cost 12000, 24000, 48000 and 120000. 予防補修 repairs on entering Ⅳ,
@@ -52,6 +54,11 @@ Public Class 最適修繕政策Tests
         ' Ⅱ (0.5 × 120000 + 0.5 × 156000 / 1.04) / (1 - 0.5/1.04) = 260000.
         Assert.Equal("工法Ⅳ 工法Ⅲ 工法Ⅱ 工法Ⅰ", 結果(1, "平均政策４ || ' ' || 平均政策３ || ' ' || 平均政策２ || ' ' || 平均政策１"))
         Assert.Equal("6000 12000 36000 108000 12000 156000 260000", 結果(1, "printf('%.0f %.0f %.0f %.0f %d %.0f %.0f', 平均費用, 相対費用４, 相対費用３, 相対費用２, 平均修費４, LCCOK, LCC2)"))
+        ' Repairing at Ⅳ saves a year's discounted cost of staying: (0.5 × (LCC4 + 12000) + 0.5 × (LCC3 +
+        ' 24000)) / 1.04 - LCCOK, with LCC4 and LCC3 as stored.
+        Assert.Equal("33530 33530 33530", 結果(1, "printf('%.0f %.0f %.0f', (0.5 * (LCC4 + 12000) + 0.5 * (LCC3 + 24000)) / 1.04 - LCCOK, 割引４便益, 平均４便益)"))
+        ' Where staying is barred, the cheaper of the two methods at Ⅳ is chosen.
+        Assert.Equal("工法Ⅳ安 工法Ⅳ安", 結果(3, "平均政策４ || ' ' || 割引政策４"))
         ' 事後補修 leaves OK, Ⅳ and Ⅲ (two years each) and repairs on entering Ⅱ: 48000 / 6 = 8000;
         ' relative costs 2 × 8000, 4 × 8000 and 120000 - 2 × 8000.
         Assert.Equal("放置 放置 工法Ⅱ 工法Ⅰ", 結果(2, "平均政策４ || ' ' || 平均政策３ || ' ' || 平均政策２ || ' ' || 平均政策１"))

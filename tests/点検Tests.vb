@@ -11,7 +11,7 @@ Public Class 点検Tests
     Private Sub 開始()
         データフォルダ()
         実行("dbams-o.mdb", "DELETE FROM グルーピング WHERE DB管理番号 = 2; " &
-             "UPDATE グルーピング SET コ床ひび4 = 2, コ床ひび3 = 1, コ床遊離2 = 3, コ床総数 = 7, 鋼桁腐食1 = 1, 鋼桁亀裂4 = 2, 鋼桁亀裂3 = 1, 支承4 = 2 WHERE DB管理番号 = 0; " &
+             "UPDATE グルーピング SET コ床ひび4 = 2, コ床ひび3 = 1, コ床遊離2 = 3, コ床総数 = 7, 鋼桁腐食1 = 1, 鋼桁亀裂4 = 2, 鋼桁亀裂3 = 1, 支承4 = 2, 橋面積 = 600.5 WHERE DB管理番号 = 0; " &
              "UPDATE グルーピング SET コ下総数 = 0 WHERE DB管理番号 = 1")
         実行("inspection.mdb", "DELETE FROM E031橋梁部材損傷; INSERT INTO E031橋梁部材損傷 VALUES " &
              "('10001', '0101', '青葉橋', '1', 'ＲＣ床版', '20110621', 'Dc', '0101', 14, 4), " &
@@ -81,7 +81,7 @@ Public Class 点検Tests
         Assert.Equal("3", fr点検.t_1_2_3.Text)
         Assert.Equal("1", fr点検.t_4_2_4.Text)
         Assert.Equal({"7", "7", "6", "12"}, {fr点検.lbコ床t.Text, fr点検.tx7_1.Text, fr点検.tx7_4.Text, fr点検.tx7_5.Text})
-        Assert.Equal({"600", "2"}, {fr点検.tx7_6.Text, fr点検.tx7_7.Text})
+        Assert.Equal({"600.5", "2"}, {fr点検.tx7_6.Text, fr点検.tx7_7.Text})
     End Sub
 
     <Fact>
@@ -156,6 +156,11 @@ Public Class 点検Tests
         予約(DialogResult.OK)
         h.Button1.PerformClick()
         Assert.Equal("劣化分布の合計を１００％以内にしてください", 表示された文(0))
+        Assert.True(h.Visible)
+        h.t_1_1_1.Text = ""
+        予約(DialogResult.OK)
+        h.Button1.PerformClick()
+        Assert.Equal("数値を入力してください", 表示された文(0))
         Assert.True(h.Visible)
         h.Close()
     End Sub

@@ -40,6 +40,10 @@ Public Class 親Tests
         Next
         f.meメニュー.PerformClick()
         Assert.True(frメニュー.Visible)
+        ' With no screen shown, as after closing one through its title bar, the menu bar still opens one.
+        frメニュー.Hide()
+        f.me点検.PerformClick()
+        Assert.True(fr点検.Visible)
 
         ' 終了 asks first; No keeps the program running.
         予約(DialogResult.No)
