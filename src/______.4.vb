@@ -273,7 +273,8 @@ Public Class 点検手動入力
         For Each tb As Object In obj2
             If Not IsNumeric(tb.Text) OrElse (tb IsNot tx7_6 AndAlso 整数範囲外(tb.Text)) Then blo = False
         Next
-        ' Stop before the CInt conversions below, which throw on text that is not numeric.
+        ' Stop before the CInt conversions below, which throw on text that is not numeric or out of
+        ' the Integer range.
         If Not blo Then Exit Sub
 
         ' IsNumeric accepts decimals, and CInt rounds them half to even, so "2.5" becomes 2 and

@@ -543,9 +543,8 @@ Module opti
             Else
                 k = m2(j)
                 For i = 0 To m2(j)
-                    ' Divides by 10^(4k) to bring the leading group before the decimal point. For
-                    ' example, 120345 becomes 12.0345, giving 12, and the remainder scales back to
-                    ' 345.
+                    ' The leading group is the whole part of k2 / 10^(4k). For example, 120345 gives
+                    ' 12, and the remainder 120345 - 12 * 10^4 gives 345.
                     sl(j, i) = Int(k2 / (10 ^ (4 * k)))
                     k2 = k2 - sl(j, i) * (10 ^ (4 * k))
                     k = k - 1

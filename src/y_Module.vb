@@ -219,8 +219,8 @@ Module y_DataModule
             ocn.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-            ' Any failure of the CREATE sets be_table True, not only an existing table, and
-            ' callers then treat the table as existing.
+            ' Any failure of the CREATE sets be_table True, not only an existing table;
+            ' NewDataTable then asks only if the table exists.
             be_table = True
             ocn.Close()
         End Try
