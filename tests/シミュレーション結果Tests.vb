@@ -175,7 +175,7 @@ Public Class シミュレーション結果Tests
                                                                  z.btClose.PerformClick()
                                                              End Sub))
         f.bt会計.PerformClick()
-        Dim 行 As Func(Of Integer, Boolean, String) = Function(y, 戻れる) y & "年目 " & If(額(y, 2) < 0, "▼", "") & 額(y, 2).ToString("C") & " " & 額(y, 0).ToString("C") & " " & 戻れる
+        Dim 行 As Func(Of Integer, Boolean, String) = Function(y, 戻れる) y & "年目 " & If(額(y, 2) < 0, "▼", "") & Math.Abs(額(y, 2)).ToString("C") & " " & 額(y, 0).ToString("C") & " " & 戻れる
         Assert.Equal({行(1, False), 行(2, True)}, 表)
     End Sub
 

@@ -16,17 +16,12 @@ Public Class 修繕政策選定Tests
         "DELETE FROM 最適修繕政策; INSERT INTO 最適修繕政策 (ID, 橋梁ID, 橋梁名, 部材, 損傷形態, 修繕１ID, 修繕２ID, 修繕３ID, 修繕４ID, 劣化過程参照ID, 判定方法) VALUES " &
         "(1, 0, '一般', 'コンクリート床版', '床版ひびわれ', 1110112, 121, 131, 141, 1, '平均費用法');"
 
-    ' A fresh data folder with the rows above (and more SQL), and fr選定 started anew: a run left
-    ' by an earlier test is released and discarded first.
+    ' A fresh data folder with the rows above (and more SQL), and fr選定 started anew.
     Private Sub 開始(Optional ByVal 追加行 As String = "")
         データフォルダ()
         実行("dbams-o.mdb", 行 & 追加行)
+        新しい選定画面()
         fr選定.Show()
-        If fr選定.bt解除.Enabled Then fr選定.bt解除.PerformClick()
-        If fr選定.bt終了.Enabled Then
-            予約(DialogResult.No, DialogResult.Yes)
-            fr選定.bt終了.PerformClick()
-        End If
         fr選定.rb一般.Checked = True
         fr選定.bt開始.PerformClick()
     End Sub

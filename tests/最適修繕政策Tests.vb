@@ -99,13 +99,12 @@ Public Class 最適修繕政策Tests
     Public Sub 修繕政策選定で作った橋梁の行を一般の戦略で導出し表示しシミュレーションが使う()
         データフォルダ()
         開く()
+        新しい選定画面()
         fr最適化.rb補修工法選択.Checked = True
         fr最適化.bt選択.PerformClick()
-        ' 修繕政策選定 from the start (an earlier test may have left it started): 青葉橋 gets its own row
-        ' for コンクリート床版 / 床版ひびわれ, with 部分打換え in place of 鋼板接着 at Ⅱ.
+        ' 修繕政策選定 from the start: 青葉橋 gets its own row for コンクリート床版 / 床版ひびわれ, with
+        ' 部分打換え in place of 鋼板接着 at Ⅱ.
         With fr選定
-            If .bt解除.Enabled Then .bt解除.PerformClick()
-            If .bt終了.Enabled Then 予約(DialogResult.No, DialogResult.Yes) : .bt終了.PerformClick()
             .bt開始.PerformClick()
             .rb個別.Checked = True
             .cb_br.SelectedItem = "青葉橋"

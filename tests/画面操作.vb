@@ -30,6 +30,15 @@ Public Module 画面操作
         Return data
     End Function
 
+    ''' <summary>
+    ''' Puts a new 修繕政策選定 in fr選定. The one instance keeps what an earlier test left started, and
+    ''' Mono runs its Load again once 親Tests has given it a new 親, which leaves 開始 and 解除 unusable.
+    ''' </summary>
+    Public Sub 新しい選定画面()
+        fr選定.Hide()
+        fr選定 = New 修繕政策選定
+    End Sub
+
     ''' <summary>Runs SQL on one .mdb of the data folder (a name such as "MICHI.mdb", or a full path).</summary>
     Public Sub 実行(ByVal mdb As String, ByVal sql As String)
         If Not Path.IsPathRooted(mdb) Then mdb = Path.Combine(Environment.CurrentDirectory, "C:/Program Files/BMS_1/data_source", mdb)
