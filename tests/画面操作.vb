@@ -11,6 +11,7 @@ Imports System.Linq
 Public Module 画面操作
     Private ReadOnly 予定 As New Queue(Of Object)
     Public ReadOnly 表示された文 As New List(Of String)
+    Private ReadOnly 答えた As New List(Of Form)
     Private WithEvents 監視 As Timer
 
     ''' <summary>
@@ -85,14 +86,19 @@ Public Module 画面操作
 
     Private Sub 監視_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles 監視.Tick
         ' The last opened first, so that a dialog or message box shown from a dialog is the one answered.
+        ' A window answered may still show for a while as it closes; it is answered again only once it
+        ' has been hidden (a file dialog is shown again by the same form).
+        答えた.RemoveAll(Function(w) Not w.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
-            If Not f.Visible OrElse Not f.Modal Then Continue For
+            If Not f.Visible OrElse Not f.Modal OrElse 答えた.Contains(f) Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
+                答えた.Add(f)
                 表示された文.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 Dim answer As DialogResult = If(予定.Count > 0 AndAlso TypeOf 予定.Peek() Is DialogResult, CType(予定.Dequeue(), DialogResult), DialogResult.OK)
                 f.DialogResult = answer
                 f.Close()
             ElseIf 予定.Count > 0 AndAlso TypeOf 予定.Peek() Is Action(Of Form) Then
+                答えた.Add(f)
                 CType(予定.Dequeue(), Action(Of Form))(f)
             End If
             Exit For
