@@ -12,6 +12,7 @@ Public Module 画面操作
     Private ReadOnly 予定 As New Queue(Of Object)
     Public ReadOnly 表示された文 As New List(Of String)
     Private ReadOnly 答えた As New List(Of Form)
+    Private 見えた As New List(Of Form)
     Private WithEvents 監視 As Timer
 
     ''' <summary>
@@ -87,10 +88,14 @@ Public Module 画面操作
     Private Sub 監視_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles 監視.Tick
         ' The last opened first, so that a dialog or message box shown from a dialog is the one answered.
         ' A window answered may still show for a while as it closes; it is answered again only once it
-        ' has been hidden (a file dialog is shown again by the same form).
+        ' has been hidden (a file dialog is shown again by the same form). A window is answered from the
+        ' tick after it first shows, when its buttons can be pressed.
         答えた.RemoveAll(Function(w) Not w.Visible)
+        Dim 前 As List(Of Form) = 見えた
+        見えた = Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Visible).ToList()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             If Not f.Visible OrElse Not f.Modal OrElse 答えた.Contains(f) Then Continue For
+            If Not 前.Contains(f) Then Exit For
             If f.GetType().Name = "MessageBoxForm" Then
                 答えた.Add(f)
                 表示された文.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
