@@ -244,8 +244,10 @@ Public Class グループ予算制約
             MessageBox.Show("年次を選択してください", "選択エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         ElseIf tx_in.Text = "" Then
             MessageBox.Show("金額を入力してください", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf Not IsNumeric(tx_in.Text) Then
+            MessageBox.Show("数値を入力してください", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            ' The text is converted implicitly, so it must be numeric.
+            ' The text is numeric here and is converted implicitly.
             Dim 予算 As Integer = tx_in.Text
             Dim 割り当て As Integer
 
@@ -279,6 +281,8 @@ Public Class グループ予算制約
             MessageBox.Show("グループを選択してください", "選択エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         ElseIf tx_in.Text = "" Then
             MessageBox.Show("割合を入力してください", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf Not IsNumeric(tx_in.Text) Then
+            MessageBox.Show("数値を入力してください", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             Dim 予算 As Integer = tx_in.Text
             Dim 割り当て As Integer
@@ -314,6 +318,8 @@ Public Class グループ予算制約
             MessageBox.Show("グループを選択してください", "選択エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         ElseIf tx_in.Text = "" Then
             MessageBox.Show("割合を入力してください", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf Not IsNumeric(tx_in.Text) Then
+            MessageBox.Show("数値を入力してください", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             Dim 予算 As Integer = tx_in.Text
 

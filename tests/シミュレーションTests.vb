@@ -221,6 +221,14 @@ Public Class シミュレーションTests
         f.tb_term.Text = "4"
         予約(予算(100, 0, 10, 1, 0, 50))
         f.bt_gr制約.PerformClick()
+        ' The wizard refuses an amount that is no number with a message.
+        Dim g As New グループ予算制約
+        g.Show()
+        g.tx_in.Text = "abc"
+        予約()
+        g.bt_up.PerformClick()
+        Assert.Equal({"数値を入力してください"}, 表示された文)
+        g.Close()
         For Each 制約 As RadioButton In {f.rb予算制約, f.rb指定, f.rb現状維持}
             制約.PerformClick()
             If 制約 Is f.rb指定 Then f.tx指定損傷度.Text = "1" : f.ckコンポーネント単位.Checked = False
