@@ -62,11 +62,11 @@ Module Moduledata1
         cmd.CommandText = " UPDATE " + tbname + setsql + wheresql
         oda.UpdateCommand = cmd
         For j = 0 To nmax
-            Create_SelectParameter(prm, member(j), type(j))
+            Create_UpdateParameter(prm, member(j), type(j))
             oda.UpdateCommand.Parameters.Add(prm)
         Next j
         For j = 0 To nmax
-            Create_UpdateParameter(prm, member(j), type(j))
+            Create_SelectParameter(prm, member(j), type(j))
             oda.UpdateCommand.Parameters.Add(prm)
         Next j
     End Sub
