@@ -20,6 +20,8 @@ Partial Public Class 個別橋梁
         Dim s As String
 
         iRow = ListBox1.SelectedIndex
+        ' Clearing the list for a reload raises this event with no selection.
+        If iRow = -1 Then Exit Sub
         Dim MySeiriNum2 As String '選択された径間の整理番号を入れる
         ' tb径間番号 rows were added to ListBox1 in row order, so the list index is also the row
         ' index.
@@ -29,8 +31,8 @@ Partial Public Class 個別橋梁
         With tb上部工
             '上部工テーブルから径間番号に対応する整理番号２をもつレコードを探す
             j1 = .Rows.Count
-            ' If no row matches, iRow keeps the list index from above, and the row at that
-            ' position is shown.
+            ' If no row matches, iRow stays -1 and the boxes are emptied.
+            iRow = -1
             For I = 0 To j1 - 1
                 If .Rows(I).Item("整理番号２") = MySeiriNum2 Then
                     iRow = I
@@ -38,13 +40,20 @@ Partial Public Class 個別橋梁
                 End If
             Next
             '上部工テーブルでiRowが対応する径間データをポイント
-            If j1 <> 0 Then
+            If iRow <> -1 Then
                 TextBox64.Text = .Rows(iRow).Item("構造体番号")
                 TextBox65.Text = .Rows(iRow).Item("桁形式区分")
                 TextBox66.Text = .Rows(iRow).Item("路面位置")
                 TextBox67.Text = .Rows(iRow).Item("適用示方書１")
                 TextBox68.Text = .Rows(iRow).Item("適用示方書２")
                 TextBox69.Text = .Rows(iRow).Item("適用示方書３")
+            Else
+                TextBox64.Text = ""
+                TextBox65.Text = ""
+                TextBox66.Text = ""
+                TextBox67.Text = ""
+                TextBox68.Text = ""
+                TextBox69.Text = ""
             End If
         End With
 
@@ -59,14 +68,17 @@ Partial Public Class 個別橋梁
         Dim j As Integer
         With tb支間長
             j = .Rows.Count
+            iRow = -1
             For I = 0 To j - 1
                 If s = .Rows(I).Item("径間番号") Then
                     iRow = I
                     Exit For
                 End If
             Next
-            If j <> 0 Then
+            If iRow <> -1 Then
                 TextBox1.Text = .Rows(iRow).Item("支間長")
+            Else
+                TextBox1.Text = ""
             End If
         End With
 
@@ -76,6 +88,7 @@ Partial Public Class 個別橋梁
         Dim iRow As Integer
 
         iRow = ListBox3.SelectedIndex
+        If iRow = -1 Then Exit Sub
         With tb上部工
             ' ListBox3 was filled in tb上部工 row order, so the list index is the row index.
             TextBox27.Text = .Rows(iRow).Item("材料区分")
@@ -90,6 +103,7 @@ Partial Public Class 個別橋梁
         Dim iRow As Integer
 
         iRow = ListBox4.SelectedIndex
+        If iRow = -1 Then Exit Sub
         With tb下部工
             ' The same order rule as ListBox3 applies, with ListBox4 filled from tb下部工.
             TextBox25.Text = .Rows(iRow).Item("橋台橋脚構造形式")
@@ -101,6 +115,7 @@ Partial Public Class 個別橋梁
         Dim iRow As Integer
 
         iRow = ListBox5.SelectedIndex
+        If iRow = -1 Then Exit Sub
         ' The first index selects the column in ParaName order: type, material, form, design
         ' class.
         TextBox30.Text = ar高欄(0, iRow)

@@ -74,7 +74,17 @@ Public Class 個別橋梁Tests
             Assert.Equal({"2", "S02", "Ｔ桁", "上路", "H2道示", "31.0"}, { .Label6.Text, .TextBox64.Text, .TextBox65.Text, .TextBox66.Text, .TextBox67.Text, .TextBox1.Text})
             .ListBox3.SelectedIndex = 1
             Assert.Equal({"鋼", "鈑桁", "単純鈑桁", "ＲＣ", "220"}, { .TextBox27.Text, .TextBox28.Text, .TextBox29.Text, .TextBox17.Text, .TextBox18.Text})
+            ' No selection, as clearing the lists for a reload leaves on .NET, changes nothing.
+            For Each l As ListBox In { .ListBox1, .ListBox3, .ListBox4, .ListBox5}
+                l.SelectedIndex = -1
+            Next
+            Assert.Equal("S02", .TextBox64.Text)
         End With
+        ' A span with no superstructure and no span length shows none, not another span's.
+        実行("MICHI.mdb", "DELETE FROM D015橋梁上部工 WHERE 整理番号２='0002'; DELETE FROM D017橋梁径間 WHERE 整理番号１='20001' AND 径間番号='2'")
+        表示("20001")
+        fr諸元.ListBox1.SelectedIndex = 1
+        Assert.Equal({"2", "", "", ""}, {fr諸元.Label6.Text, fr諸元.TextBox64.Text, fr諸元.TextBox69.Text, fr諸元.TextBox1.Text})
     End Sub
 
     <Fact>
