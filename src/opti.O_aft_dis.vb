@@ -205,7 +205,7 @@ Partial Module opti
             das(iter) = ds(iter)
         Next
 15:     GoTo 10
-30:     uu(nc) = n_line(nc, 0) + uu(0)
+30:     uu(nc) = n_line(nc, 0) + uu(n_line(nc, 1))
         For j = 0 To nc - 1
             ' Stages left on option 0 get 0.
             If das(j) = 0 Then

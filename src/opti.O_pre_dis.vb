@@ -265,7 +265,7 @@ Partial Module opti
             Next
         Loop
 
-        uu(nc) = i(nc, 0) + uu(0)
+        uu(nc) = i(nc, 0) + uu(i(nc, 1))
         For o = 0 To nc - 1
             If das(o) = 0 Then
                 b_dis(o) = 0

@@ -207,7 +207,7 @@ Partial Module opti
         GoTo 10
 20:
 
-        uu(nc) = i(nc, 0) + uu(0)
+        uu(nc) = i(nc, 0) + uu(i(nc, 1))
 
         '***     Final optimal rout determination
         For l = 0 To nc - 1

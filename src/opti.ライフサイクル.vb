@@ -139,8 +139,8 @@ Module opti
         For j = 0 To nc - 1
             LCCA(j) = sm2(j, nc)
         Next
-        ' The last state's cost is its action cost plus the cost from state 0.
-        LCCA(nc) = a(nc, 0) + LCCA(0)
+        ' The last state's cost is its action cost plus the cost from the state that action leads to.
+        LCCA(nc) = a(nc, 0) + LCCA(a(nc, 1))
 
         'rbc() 再生品の価格　このプログラムでは市場価格一定なので計算不要
 

@@ -43,9 +43,10 @@ Public Class 最適修繕政策Tests
         ' listed first at Ⅳ.
         実行("dbams-o.mdb", "DELETE FROM 劣化過程 WHERE パターン整理番号 = 1;" &
             "INSERT INTO 劣化過程 (ID, パターン整理番号, 損傷度, OK, [4], [3], [2], [1]) VALUES (901, 1, 'OK', 0.5, 0.5, 0, 0, 0), (902, 1, 'Ⅳ', 0, 0.5, 0.5, 0, 0), (903, 1, 'Ⅲ', 0, 0, 0.5, 0.5, 0), (904, 1, 'Ⅱ', 0, 0, 0, 0.5, 0.5);" &
-            "INSERT INTO 修繕工法 (ID, 修繕工法名, 修繕単価, 単位, 回復ランク) VALUES (1941, '工法Ⅳ', 1000, 'm2', 'OK'), (1931, '工法Ⅲ', 2000, 'm2', 'OK'), (1921, '工法Ⅱ', 4000, 'm2', 'OK'), (1911, '工法Ⅰ', 10000, 'm2', 'OK'), (1942, '工法Ⅳ安', 500, 'm2', 'OK');" &
+            "INSERT INTO 修繕工法 (ID, 修繕工法名, 修繕単価, 単位, 回復ランク) VALUES (1941, '工法Ⅳ', 1000, 'm2', 'OK'), (1931, '工法Ⅲ', 2000, 'm2', 'OK'), (1921, '工法Ⅱ', 4000, 'm2', 'OK'), (1911, '工法Ⅰ', 10000, 'm2', 'OK'), (1942, '工法Ⅳ安', 500, 'm2', 'OK'), (1912, '工法Ⅰ半', 5000, 'm2', 'Ⅲ');" &
             "UPDATE 最適修繕政策 SET 劣化過程参照ID = 1, 修繕４ID = 1941, 修繕３ID = 1931, 修繕２ID = 1921, 修繕１ID = 1911, 戦略ID = 100 + ID WHERE ID IN (1, 2);" &
-            "UPDATE 最適修繕政策 SET 劣化過程参照ID = 1, 修繕４ID = 19421941, 修繕３ID = 1931, 修繕２ID = 1921, 修繕１ID = 1911, 戦略ID = 101 WHERE ID = 3")
+            "UPDATE 最適修繕政策 SET 劣化過程参照ID = 1, 修繕４ID = 19421941, 修繕３ID = 1931, 修繕２ID = 1921, 修繕１ID = 1911, 戦略ID = 101 WHERE ID = 3;" &
+            "UPDATE 最適修繕政策 SET 劣化過程参照ID = 1, 修繕４ID = 1941, 修繕３ID = 1931, 修繕２ID = 1921, 修繕１ID = 1912, 戦略ID = 96 + ID WHERE ID IN (4, 5, 6)")
         開く()
         導出()
         ' Per element the methods cost 12000, 24000, 48000 and 120000. 予防補修 repairs on entering Ⅳ,
@@ -63,6 +64,13 @@ Public Class 最適修繕政策Tests
         ' relative costs 2 × 8000, 4 × 8000 and 120000 - 2 × 8000.
         Assert.Equal("放置 放置 工法Ⅱ 工法Ⅰ", 結果(2, "平均政策４ || ' ' || 平均政策３ || ' ' || 平均政策２ || ' ' || 平均政策１"))
         Assert.Equal("8000 16000 32000 104000", 結果(2, "printf('%.0f %.0f %.0f %.0f', 平均費用, 相対費用４, 相対費用３, 相対費用２)"))
+        ' Rows 4 to 6 are 最適, 予防 and 事後補修 with a method at Ⅰ that leads back to Ⅲ only. A year's
+        ' stay at Ⅱ ends at Ⅱ or at Ⅰ, whose value is that method's cost plus the value of Ⅲ, under either
+        ' policy: (0.5 × (LCC2 + 修費２) + 0.5 × ((修費１ + LCC3) + 修費１)) / 1.04 - LCCOK is 割引２便益.
+        For Each id As Integer In {4, 5, 6}
+            Dim 数() As String = CStr(結果(id, "printf('%.0f %.0f %.0f %.0f', (0.5 * (LCC2 + 割引修費２) + 0.5 * ((割引修費１ + LCC3) + 割引修費１)) / 1.04 - LCCOK, 割引２便益, (0.5 * (LCCA2 + 平均修費２) + 0.5 * ((平均修費１ + LCCA3) + 平均修費１)) / 1.04 - LCCAOK, 平均２便益)")).Split(" "c)
+            Assert.Equal({数(0), 数(2)}, {数(1), 数(3)})
+        Next
     End Sub
 
     <Fact>
