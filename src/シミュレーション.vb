@@ -560,10 +560,10 @@ Partial Public Class シミュレーション
 
 
     End Sub
-    ' The term is read here, once it is known not to be empty.
+    ' The term is read here, once it is known to be a number.
     Private Function 条件確認() As Boolean
 
-        If tb_term.Text = "" Then
+        If Not IsNumeric(tb_term.Text) Then
             MessageBox.Show("シミュレーション期間を設定してください．")
             Exit Function
 
@@ -649,7 +649,7 @@ Partial Public Class シミュレーション
                 MessageBox.Show("管理水準をを設定してください．")
                 Exit Function
 
-            ElseIf tx指定損傷度.Text > 5 Then
+            ElseIf Not IsNumeric(tx指定損傷度.Text) OrElse tx指定損傷度.Text > 5 Then
                 MessageBox.Show("管理水準は１～５の値を代入してください．")
                 Exit Function
             ElseIf tx指定損傷度.Text < 1 Then

@@ -288,11 +288,19 @@ Public Class シミュレーションTests
         f.bt_s_cul.PerformClick()
         Assert.Equal({"前回の結果が保存されていません。シミュレーションを続けてよろしいですか？"}, 表示された文)
         Assert.Equal("", f.stb状態.Text)
-        ' An empty term stops it with its message.
-        f.tb_term.Text = ""
-        予約()
+        ' An empty term stops it with its message, as do a term and a target level that are no number.
+        For Each 期間 As String In {"", "abc"}
+            f.tb_term.Text = 期間
+            予約()
+            f.bt_s_cul.PerformClick()
+            Assert.Equal({"シミュレーション期間を設定してください．"}, 表示された文)
+        Next
+        f.tb_term.Text = "4"
+        f.rb指定.PerformClick()
+        f.tx指定損傷度.Text = "a"
+        予約(DialogResult.OK)
         f.bt_s_cul.PerformClick()
-        Assert.Equal({"シミュレーション期間を設定してください．"}, 表示された文)
+        Assert.Equal({"前回の結果が保存されていません。シミュレーションを続けてよろしいですか？", "管理水準は１～５の値を代入してください．"}, 表示された文)
         Assert.Equal("", f.stb状態.Text)
     End Sub
 
