@@ -66,7 +66,8 @@ Public Class 最適修繕政策Tests
         Assert.Equal("8000 16000 32000 104000", 結果(2, "printf('%.0f %.0f %.0f %.0f', 平均費用, 相対費用４, 相対費用３, 相対費用２)"))
         ' Rows 4 to 6 are 最適, 予防 and 事後補修 with a method at Ⅰ that leads back to Ⅲ only. A year's
         ' stay at Ⅱ ends at Ⅱ or at Ⅰ, whose value is that method's cost plus the value of Ⅲ, under either
-        ' policy: (0.5 × (LCC2 + 修費２) + 0.5 × ((修費１ + LCC3) + 修費１)) / 1.04 - LCCOK is 割引２便益.
+        ' policy: (0.5 × (LCC2 + 修費２) + 0.5 × ((修費１ + LCC3) + 修費１)) / 1.04 - LCCOK is 割引２便益, and
+        ' the same with the LCCA columns is 平均２便益.
         For Each id As Integer In {4, 5, 6}
             Dim 数() As String = CStr(結果(id, "printf('%.0f %.0f %.0f %.0f', (0.5 * (LCC2 + 割引修費２) + 0.5 * ((割引修費１ + LCC3) + 割引修費１)) / 1.04 - LCCOK, 割引２便益, (0.5 * (LCCA2 + 平均修費２) + 0.5 * ((平均修費１ + LCCA3) + 平均修費１)) / 1.04 - LCCAOK, 平均２便益)")).Split(" "c)
             Assert.Equal({数(0), 数(2)}, {数(1), 数(3)})
